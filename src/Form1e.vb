@@ -323,7 +323,7 @@ Public Class Form1e
             IStr = "72"
         ElseIf e.KeyCode = Keys.HangulMode Then
             IStr = "21"
-        ElseIf e.KeyCode = Keys.Hangul Then
+        ElseIf e.KeyCode = Keys.HanguelMode Then
             IStr = "21"
         ElseIf e.KeyCode = Keys.HanjaMode Then
             IStr = "25"

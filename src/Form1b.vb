@@ -1,0 +1,224 @@
+Imports System.Threading
+
+Partial Public Class Form1b
+
+    Protected Overrides ReadOnly Property CreateParams() As CreateParams
+        Get
+            Dim cp As CreateParams = MyBase.CreateParams
+            If DropShadowSupported Then
+                ' CS_DROPSHADOW gives the borderless window a shadow.
+                cp.ClassStyle = (cp.ClassStyle Or CS_DROPSHADOW)
+            End If
+            Return cp
+        End Get
+    End Property
+
+    Private Const CS_DROPSHADOW As Integer = &H20000
+    Public Shared ReadOnly Property DropShadowSupported() As Boolean
+        Get
+            'Very simple test to see if we think Drop Shadows are supported. Might not be correct, but if its wrong, little will break
+            Return IsWindowsXPOrAbove
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property IsWindowsXPOrAbove() As Boolean
+        Get
+            Dim osInfo As OperatingSystem = Environment.OSVersion
+            ' NT version 5.1 or later counts as XP or above.
+            Return osInfo.Platform = PlatformID.Win32NT AndAlso osInfo.Version.CompareTo(New Version(5, 1, 0, 0)) >= 0
+        End Get
+    End Property
+
+    Private Sub Form1b_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.TopMost = True
+
+        ' The form sees Enter and Escape before the focused control does.
+        Me.KeyPreview = True
+
+    End Sub
+
+    Private Sub Form1b_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+
+        Form1.OutBoxR1.Focus()
+        Form1.ToolOn = False
+        Form1.ShiftBox1.Text = ""
+        Form1.Form1bBox1.Text = "0"
+
+        ' The last position is handed back to Form1 as text before the form goes away.
+        Form1.Form1bLBox1.Text = CType(Left, String)
+        Form1.Form1bTBox1.Text = CType(Top, String)
+
+        ' The fade-in timer is stopped so it cannot raise the opacity during the fade-out.
+        TimerO.Enabled = False
+        ' Opacity steps 1.0, 0.9 ... 0.1, ten frames of 5 ms each. Refresh repaints each frame
+        ' because Sleep blocks the UI thread.
+        Dim iX1 As Integer = 100
+        Do
+            Me.Opacity = (iX1 / 100)
+            Me.Refresh()
+            Thread.Sleep(5)
+            iX1 += -10
+        Loop While iX1 >= 10
+    End Sub
+
+    ''' <summary>
+    ''' TimerO runs from start-up at 50 ms. Each tick adds 0.25 and the timer stops once opacity
+    ''' reaches 1.0.
+    ''' </summary>
+    Private Sub TimerO_Tick(sender As System.Object, e As System.EventArgs) Handles TimerO.Tick
+        Me.Opacity += 0.25
+        If Me.Opacity >= 1.0 Then TimerO.Enabled = False
+    End Sub
+
+    Private Sub Form1b_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            ' Has no effect while OkayButton1 is disabled.
+            OkayButton1.PerformClick()
+        ElseIf e.KeyCode = Keys.Escape Then
+            Me.Close()
+
+        End If
+    End Sub
+
+    Private Sub Form1b_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseClick
+        CloseButton1.Focus()
+    End Sub
+
+    Private Sub CutToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CutToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Cut()
+        End If
+    End Sub
+
+    Private Sub CopyToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Copy()
+        End If
+    End Sub
+
+    Private Sub PasteToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Paste()
+        End If
+    End Sub
+
+    Private Sub SelectAllToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles SelectAllToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).SelectAll()
+        End If
+    End Sub
+
+    Private Sub UndoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles UndoToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Undo()
+        End If
+    End Sub
+
+    Private Sub RedoToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles RedoToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Redo()
+        End If
+    End Sub
+
+    Private Sub EditTimer1_Tick(sender As System.Object, e As System.EventArgs) Handles EditTimer1.Tick
+        ' A TextBox such as WrapperBox1 leaves the menu items as they are.
+        If TypeOf Me.ActiveControl Is TextBox Then
+        ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
+            If DirectCast(Me.ActiveControl, RichTextBox).CanUndo Then
+                UndoToolStripMenuItem1.Enabled = True
+            Else
+                UndoToolStripMenuItem1.Enabled = False
+            End If
+            If DirectCast(Me.ActiveControl, RichTextBox).CanRedo Then
+                RedoToolStripMenuItem1.Enabled = True
+            Else
+                RedoToolStripMenuItem1.Enabled = False
+            End If
+            If DirectCast(Me.ActiveControl, RichTextBox).CanSelect Then
+                SelectAllToolStripMenuItem1.Enabled = True
+            Else
+                SelectAllToolStripMenuItem1.Enabled = False
+            End If
+            CutToolStripMenuItem1.Enabled = True
+            CopyToolStripMenuItem1.Enabled = True
+            PasteToolStripMenuItem1.Enabled = True
+
+        Else
+            UndoToolStripMenuItem1.Enabled = False
+            RedoToolStripMenuItem1.Enabled = False
+            CutToolStripMenuItem1.Enabled = False
+            CopyToolStripMenuItem1.Enabled = False
+            PasteToolStripMenuItem1.Enabled = False
+            SelectAllToolStripMenuItem1.Enabled = False
+
+        End If
+    End Sub
+
+    Private Sub CloseButton1_Click(sender As System.Object, e As System.EventArgs) Handles CloseButton1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OkayTimer1_Tick(sender As System.Object, e As System.EventArgs) Handles OkayTimer1.Tick
+        ' Polled every 250 ms, so the button can lag the text briefly.
+        If InBoxR1.Text = "" Then
+            OkayButton1.Enabled = False
+        Else
+            OkayButton1.Enabled = True
+        End If
+    End Sub
+
+    Private Sub OkayButton1_Click(sender As System.Object, e As System.EventArgs) Handles OkayButton1.Click
+
+        Dim iii As Integer
+        Dim jjb As String = ""
+        Dim kkB As String = ""
+        ' Each comma-separated value is looked up on its own, spaces ignored, and only an exact
+        ' match in the first column of ListView1B counts.
+        Dim xValues() As String = Split(Replace(InBoxR1.Text, " ", ""), ",")
+        For y As Integer = 0 To xValues.Length - 1
+            jjb = xValues(y)
+            iii = 0
+            For n As Integer = 0 To ListView1B.Items.Count - 1
+                If ListView1B.Items(n).SubItems(0).Text = jjb Then
+                    kkB = ListView1B.Items(n).SubItems(1).Text
+                    iii += 1
+                End If
+            Next
+            If iii = 0 Then
+                Form1.Label0.Text = "No match is found."
+                Form1.Label0.Visible = True
+                Form1.SearchTimer1.Enabled = True
+
+            ElseIf iii = 1 Then
+                ' The wrapper goes round the value: "Chr" and 65 give "A for Chr(65)".
+                If WrapperBox1.Text <> "" Then jjb = WrapperBox1.Text & "(" & jjb & ")"
+                If Form1.OutBoxR1.Text = "" Then
+                    If CheckBox1.Checked Then
+                        Form1.OutBoxR1.Text = kkB & " for " & jjb
+                    Else
+                        Form1.OutBoxR1.Text = kkB
+                    End If
+                Else
+                    If CheckBox1.Checked Then
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkB & " for " & jjb
+                    Else
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkB
+                    End If
+                End If
+            End If
+        Next
+
+        Form1.xChange()
+
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        If CheckBox1.Checked Then
+            Label2.Visible = True
+            WrapperBox1.Visible = True
+        Else
+            Label2.Visible = False
+            WrapperBox1.Visible = False
+        End If
+    End Sub
+End Class

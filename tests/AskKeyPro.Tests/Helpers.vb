@@ -1,0 +1,94 @@
+Imports System.Reflection
+Imports System.Threading
+Imports AskKeyPro
+
+''' <summary>
+''' Test helpers. Every test body runs on one thread, where the program's default form
+''' instances (My.Forms) live, with ApplicationData in a temporary folder. Form1_Load is never
+''' run: its trial check ends the process.
+''' </summary>
+Public Module Helpers
+
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private ReadOnly Worker As Thread = StartWorker()
+
+    Private Function StartWorker() As Thread
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(IO.Path.GetTempPath(), "askkey-tests-" & Guid.NewGuid().ToString("N")))
+        Dim t As New Thread(Sub()
+                                For Each body As Action In Work.GetConsumingEnumerable()
+                                    body()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs body on the forms' thread; a body that waits on a dialog fails after a minute.</summary>
+    Public Sub OnUI(body As Action)
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Dim done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The test is still waiting, on a dialog or message box.")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    Public ReadOnly Property Main As Form1
+        Get
+            Return Global.AskKeyPro.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' What Form1_Load does behind its trial check, through the program's own parts: the company
+    ''' and app folders, the settings files, the settings read, and the two mark lists.
+    ''' </summary>
+    Public Sub Setup()
+        Dim appData As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        Global.AskKeyPro.My.MyProject.Computer.FileSystem.CreateDirectory(IO.Path.Combine(appData, Main.CompanyFolder, Main.AppFolder))
+        B01_Settings.CreateSettings()
+        B02_Read.ReadSettings()
+        Main.ListViewS1.Items.Clear()
+        Main.ListViewS2.Items.Clear()
+        For i As Integer = 1 To 240
+            Main.ListViewS1.Items.Add(StringModule1.NthField(B02_Read.set011, ",", i))
+            Main.ListViewS2.Items.Add(StringModule1.NthField(B02_Read.set012, ",", i))
+        Next
+        Main.OutBoxR1.Text = ""
+        Main.Label0.Visible = False
+    End Sub
+
+    ''' <summary>Lets the forms' timers tick for a while.</summary>
+    Public Sub Pump(milliseconds As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Raises a control's event as a user would, through its protected On method.</summary>
+    Public Sub Raise(target As Object, onMethod As String, args As EventArgs)
+        target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    Public Sub Click(control As Object)
+        Raise(control, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Function Setting(name As String) As String
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Main.settingsxml0)
+        Return doc.SelectSingleNode("Data/" & name).InnerText
+    End Function
+
+End Module
