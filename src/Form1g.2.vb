@@ -261,6 +261,16 @@ Partial Public Class Form1g
             xTechSymbols1()
         ElseIf ComboBox1.SelectedIndex = 18 Then
             xTechSymbols2()
+        ElseIf ComboBox1.SelectedIndex = 19 Then
+            xControlSymbols()
+        ElseIf ComboBox1.SelectedIndex = 20 Then
+            xMathOpSupp1()
+        ElseIf ComboBox1.SelectedIndex = 21 Then
+            xMathOpSupp2()
+        ElseIf ComboBox1.SelectedIndex = 22 Then
+            xMisSymbols2()
+        ElseIf ComboBox1.SelectedIndex = 23 Then
+            xMisSymArrows()
 
         End If
         If Not (ComboBox1.SelectedIndex = 0) Then

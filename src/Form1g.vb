@@ -191,7 +191,7 @@ Partial Public Class Form1g
         '
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"- Choose a field -", "Arrows", "Block elements", "Currencies", "Dingbats 1", "Dingbats 2", "Enclosed alphanumerics", "Geometric shapes", "Greek", "Greek2", "Letter-like", "Mathematical operators 1", "Mathematical operators 2", "Miscellaneous Symbols 1", "Number forms", "Punctuation", "Superscripts and Subscripts", "Technical symbols 1", "Technical symbols 2"})
+        Me.ComboBox1.Items.AddRange(New Object() {"- Choose a field -", "Arrows", "Block elements", "Currencies", "Dingbats 1", "Dingbats 2", "Enclosed alphanumerics", "Geometric shapes", "Greek", "Greek2", "Letter-like", "Mathematical operators 1", "Mathematical operators 2", "Miscellaneous Symbols 1", "Number forms", "Punctuation", "Superscripts and Subscripts", "Technical symbols 1", "Technical symbols 2", "Control pictures", "Supplemental math operators 1", "Supplemental math operators 2", "Miscellaneous Symbols 2", "Miscellaneous symbols and arrows"})
         Me.ComboBox1.Location = New System.Drawing.Point(30, 30)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(200, 21)

@@ -7,7 +7,7 @@ Imports AskKeyPro
 ''' instances (My.Forms) live, with ApplicationData in a temporary folder. Form1_Load is never
 ''' run: its trial check ends the process.
 ''' </summary>
-Public Module Helpers
+Friend Module Helpers
 
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
@@ -42,18 +42,32 @@ Public Module Helpers
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
+    ''' <summary>The program's default form instances on this thread.</summary>
+    Public ReadOnly Property Forms As Global.AskKeyPro.My.MyProject.MyForms
+        Get
+            Return Global.AskKeyPro.My.MyProject.Forms
+        End Get
+    End Property
+
     Public ReadOnly Property Main As Form1
         Get
-            Return Global.AskKeyPro.My.MyProject.Forms.Form1
+            Return Forms.Form1
         End Get
     End Property
 
     ''' <summary>
-    ''' What Form1_Load does behind its trial check, through the program's own parts: the company
-    ''' and app folders, the settings files, the settings read, and the two mark lists.
+    ''' A first run: what Form1_Load does behind its trial check, through the program's own parts,
+    ''' from an empty settings folder: the company and app folders, the settings files, the
+    ''' settings read, and the two mark lists. Form1 is shown, its Load handler taken off, and any
+    ''' other window left open is closed.
     ''' </summary>
     Public Sub Setup()
+        DetachLoad()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If open IsNot Main Then open.Close()
+        Next
         Dim appData As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        If IO.Directory.Exists(IO.Path.Combine(appData, Main.CompanyFolder)) Then IO.Directory.Delete(IO.Path.Combine(appData, Main.CompanyFolder), True)
         Global.AskKeyPro.My.MyProject.Computer.FileSystem.CreateDirectory(IO.Path.Combine(appData, Main.CompanyFolder, Main.AppFolder))
         B01_Settings.CreateSettings()
         B02_Read.ReadSettings()
@@ -63,8 +77,18 @@ Public Module Helpers
             Main.ListViewS1.Items.Add(StringModule1.NthField(B02_Read.set011, ",", i))
             Main.ListViewS2.Items.Add(StringModule1.NthField(B02_Read.set012, ",", i))
         Next
+        Main.Show()
         Main.OutBoxR1.Text = ""
         Main.Label0.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Takes Form1_Load off Form1's Load event, so that a form which shows Form1 again (Form3 on
+    ''' closing) never reaches the trial check, whose End would end the test run.
+    ''' </summary>
+    Public Sub DetachLoad()
+        Dim load As MethodInfo = GetType(Form1).GetMethod("Form1_Load", BindingFlags.Instance Or BindingFlags.NonPublic)
+        RemoveHandler Main.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), Main, load), EventHandler)
     End Sub
 
     ''' <summary>Lets the forms' timers tick for a while.</summary>
