@@ -100,6 +100,22 @@ Friend Module Helpers
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Answers the next modal dialog from a timer started before the call that opens it: look
+    ''' sees the dialog, then its button with this text is clicked.
+    ''' </summary>
+    Public Sub AnswerDialog(button As String, Optional look As Action(Of Form) = Nothing)
+        Dim answer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.Modal)
+                                    If dialog Is Nothing Then Return
+                                    answer.Stop()
+                                    If look IsNot Nothing Then look(dialog)
+                                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                                End Sub
+        answer.Start()
+    End Sub
+
     ''' <summary>Raises a control's event as a user would, through its protected On method.</summary>
     Public Sub Raise(target As Object, onMethod As String, args As EventArgs)
         target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
