@@ -194,6 +194,7 @@ Partial Public Class Form1
     Private Sub ToolButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolButton3.Click
 
         Label0.Visible = False : SearchTimer1.Enabled = False
+        ToolOn = True
 
         ShiftBox1.Text = "0" ' ### RIGHT SHIFT OFF ###
 

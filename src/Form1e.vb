@@ -51,16 +51,16 @@ Public Class Form1e
     ''' <summary>
     ''' Runs after the form has closed but before the window is destroyed, so Left and Top still
     ''' hold the final position. The popup hands focus back to the main window's output box and
-    ''' writes its state into Form1's default instance: ToolOn off, ShiftBox1 cleared, Form1dBox1
+    ''' writes its state into Form1's default instance: ToolOn off, ShiftBox1 cleared, Form1eBox1
     ''' set to "0", and the last Left and Top stored as text.
     ''' </summary>
     Private Sub Form1e_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Form1.OutBoxR1.Focus()
         Form1.ToolOn = False
         Form1.ShiftBox1.Text = ""
-        Form1.Form1dBox1.Text = "0"
-        Form1.Form1dLBox1.Text = CStr(Me.Left)
-        Form1.Form1dTBox1.Text = CStr(Me.Top)
+        Form1.Form1eBox1.Text = "0"
+        Form1.Form1eLBox1.Text = CStr(Me.Left)
+        Form1.Form1eTBox1.Text = CStr(Me.Top)
         ' The fade-in timer is turned off before the fade-out loop so that nothing raises Opacity
         ' again.
         Me.TimerO.Enabled = False

@@ -883,6 +883,7 @@ Public Class Form3
             End If
 
         End If
+        Form1.Form2Box1.Text = "1"
     End Sub
 
 End Class

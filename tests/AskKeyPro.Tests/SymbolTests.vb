@@ -134,6 +134,13 @@ Public Class SymbolTests
                      Assert.Equal(New Size(200, 100), tiff.Size)
                  End Using
 
+                 Click(inspector.ExporSettingsToolStripMenuItem)
+                 Pump(300)
+                 Assert.False(inspector.ExporSettingsToolStripMenuItem.Enabled)
+                 Forms.Form2.Close()
+                 Pump(300)
+                 Assert.True(inspector.ExporSettingsToolStripMenuItem.Enabled)
+
                  inspector.Close()
                  Assert.Equal("0", Main.Form4Box1.Text)
                  Assert.True(Main.Visible)

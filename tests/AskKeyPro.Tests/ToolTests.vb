@@ -18,9 +18,9 @@ Public Class ToolTests
                  Main.OutBoxR1.Text = ""
                  tool.CheckBox1.Checked = False
                  tool.WrapperBox1.Text = ""
-                 tool.InBoxR1.Text = "a "
+                 tool.InBoxR1.Text = "a é"
                  Click(tool.OkayButton1)
-                 Assert.Equal("97" & vbNewLine & "32", Main.OutBoxR1.Text)
+                 Assert.Equal("97" & vbNewLine & "32" & vbNewLine & "233", Main.OutBoxR1.Text)
                  tool.Close()
                  Assert.Equal("0", Main.Form1aBox1.Text)
                  Assert.False(Main.ToolOn)
@@ -55,18 +55,19 @@ Public Class ToolTests
         OnUI(Sub()
                  Setup()
                  Click(Main.ToolButton3)
+                 Assert.True(Main.ToolOn)
                  Dim tool As Form1b = Forms.Form1b
                  Assert.Equal(240, tool.ListView1B.Items.Count)
                  tool.WrapperBox1.Text = ""
-                 tool.InBoxR1.Text = "65, 66"
+                 tool.InBoxR1.Text = "65, 233"
                  Click(tool.OkayButton1)
-                 Assert.Equal("A" & vbNewLine & "B", Main.OutBoxR1.Text)
+                 Assert.Equal("A" & vbNewLine & "é", Main.OutBoxR1.Text)
 
                  tool.CheckBox1.Checked = True
                  tool.WrapperBox1.Text = "Chr"
                  tool.InBoxR1.Text = "97"
                  Click(tool.OkayButton1)
-                 Assert.Equal("A" & vbNewLine & "B" & vbNewLine & "a for Chr(97)", Main.OutBoxR1.Text)
+                 Assert.Equal("A" & vbNewLine & "é" & vbNewLine & "a for Chr(97)", Main.OutBoxR1.Text)
 
                  tool.InBoxR1.Text = "999"
                  Click(tool.OkayButton1)
@@ -115,6 +116,7 @@ Public Class ToolTests
                  Raise(tool, "OnKeyDown", New KeyEventArgs(Keys.HanguelMode))
                  Assert.Equal("112" & vbNewLine & "21", Main.OutBoxR1.Text)
                  tool.Close()
+                 Assert.Equal("0", Main.Form1eBox1.Text)
              End Sub)
     End Sub
 
