@@ -42,7 +42,7 @@ Inherits System.Windows.Forms.Form
         Dim xrow6 As New System.Windows.Forms.ListViewItem("Ͷ")
         ListViewG1.Items.Add(xrow6)
         xrow6.SubItems.Add("0376")
-        xrow6.SubItems.Add("GREEK CAPITAL LETTER PAMPHYLIAN")
+        xrow6.SubItems.Add("GREEK CAPITAL LETTER PAMPHYLIAN DIGAMMA")
         Dim xrow7 As New System.Windows.Forms.ListViewItem("ͷ")
         ListViewG1.Items.Add(xrow7)
         xrow7.SubItems.Add("0377")

@@ -87,7 +87,7 @@ Partial Class Form1g
         Dim GItem35 As New ListViewItem("∏")
         ListViewG1.Items.Add(GItem35)
         GItem35.SubItems.Add("220F")
-        GItem35.SubItems.Add(" N-ARY PRODUCT")
+        GItem35.SubItems.Add("N-ARY PRODUCT")
         Dim GItem36 As New ListViewItem("∐")
         ListViewG1.Items.Add(GItem36)
         GItem36.SubItems.Add("2210")

@@ -120,6 +120,8 @@ Partial Public Class Form1g
         ListViewG1.Items.Add(listitem84) : listitem84.SubItems.Add("22BD") : listitem84.SubItems.Add("NOR")
         Dim listitem85 As New ListViewItem("⊾")
         ListViewG1.Items.Add(listitem85) : listitem85.SubItems.Add("22BE") : listitem85.SubItems.Add("RIGHT ANGLE WITH ARC")
+        Dim listitem85a As New ListViewItem("⊿")
+        ListViewG1.Items.Add(listitem85a) : listitem85a.SubItems.Add("22BF") : listitem85a.SubItems.Add("RIGHT TRIANGLE")
         Dim listitem86 As New ListViewItem("⋀")
         ListViewG1.Items.Add(listitem86) : listitem86.SubItems.Add("22C0") : listitem86.SubItems.Add("N-ARY LOGICAL AND")
         Dim listitem87 As New ListViewItem("⋁")

@@ -211,7 +211,7 @@ Partial Public Class Form1g
         Dim plustilde As New ListViewItem("⨤")
         ListViewG1.Items.Add(plustilde)
         plustilde.SubItems.Add("2A24")
-        plustilde.SubItems.Add("PLUS SIGN WITH TILDE ABOVE ")
+        plustilde.SubItems.Add("PLUS SIGN WITH TILDE ABOVE")
 
         Dim plusdt As New ListViewItem("⨥")
         ListViewG1.Items.Add(plusdt)

@@ -117,7 +117,7 @@ Partial Public Class Form1g
         lstj = ListViewG1.Items.Add(ChrW(&H232B))
         lstj.SubItems.Add("232B") : lstj.SubItems.Add("ERASE TO THE LEFT")
         lstj = ListViewG1.Items.Add(ChrW(&H232C))
-        lstj.SubItems.Add("232C") : lstj.SubItems.Add("AAA")
+        lstj.SubItems.Add("232C") : lstj.SubItems.Add("BENZENE RING")
         lstj = ListViewG1.Items.Add(ChrW(&H232D))
         lstj.SubItems.Add("232D") : lstj.SubItems.Add("CYLINDRICITY")
 
@@ -212,7 +212,7 @@ Partial Public Class Form1g
         lstj = ListViewG1.Items.Add(ChrW(&H2356))
         lstj.SubItems.Add("2356") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL DOWNWARDS VANE")
         lstj = ListViewG1.Items.Add(ChrW(&H2357))
-        lstj.SubItems.Add("2357") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL QUADDOWNWARDS ARROW")
+        lstj.SubItems.Add("2357") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL QUAD DOWNWARDS ARROW")
         lstj = ListViewG1.Items.Add(ChrW(&H2358))
         lstj.SubItems.Add("2358") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL QUOTE UNDERBAR")
         lstj = ListViewG1.Items.Add(ChrW(&H2359))
@@ -280,7 +280,7 @@ Partial Public Class Form1g
         lstj = ListViewG1.Items.Add(ChrW(&H2375))
         lstj.SubItems.Add("2375") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL OMEGA")
         lstj = ListViewG1.Items.Add(ChrW(&H2376))
-        lstj.SubItems.Add("2376") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL ALPHA UNDERBARCARET")
+        lstj.SubItems.Add("2376") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL ALPHA UNDERBAR")
 
         lstj = ListViewG1.Items.Add(ChrW(&H2377))
         lstj.SubItems.Add("2377") : lstj.SubItems.Add("APL FUNCTIONAL SYMBOL EPSILON UNDERBAR")
@@ -298,7 +298,7 @@ Partial Public Class Form1g
         lstj = ListViewG1.Items.Add(ChrW(&H237D))
         lstj.SubItems.Add("237D") : lstj.SubItems.Add("SHOULDERED OPEN BOX")
         lstj = ListViewG1.Items.Add(ChrW(&H237E))
-        lstj.SubItems.Add("237E") : lstj.SubItems.Add("LEFT CURLY BRACKET MIDDLE PIECEBELL SYMBOL")
+        lstj.SubItems.Add("237E") : lstj.SubItems.Add("BELL SYMBOL")
 
         ' U+237F is the last code in the range, so after this row the list holds 128 new rows
         ' (&H2380 minus &H2300). Codes added past it would fall outside the block this list is

@@ -357,12 +357,12 @@ Partial Public Class Form1g
         Dim ITEM0GItem68 As New ListViewItem("⏄")
         ListViewG1.Items.Add(ITEM0GItem68)
         ITEM0GItem68.SubItems.Add("23C4")
-        ITEM0GItem68.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH TRIANGL")
+        ITEM0GItem68.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH TRIANGLE")
 
         Dim ITEM0GItem69 As New ListViewItem("⏅")
         ListViewG1.Items.Add(ITEM0GItem69)
         ITEM0GItem69.SubItems.Add("23C5")
-        ITEM0GItem69.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH TRIANGL")
+        ITEM0GItem69.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH TRIANGLE")
 
         Dim ITEM0GItem70 As New ListViewItem("⏆")
         ListViewG1.Items.Add(ITEM0GItem70)

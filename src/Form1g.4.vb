@@ -582,7 +582,7 @@ Partial Public Class Form1g
         Dim ilorld31 As New System.Windows.Forms.ListViewItem("€")
         ListViewG1.Items.Add(ilorld31)
         ilorld31.SubItems.Add("20AC")
-        ilorld31.SubItems.Add("20AC")
+        ilorld31.SubItems.Add("EURO SIGN")
         '<---------------- 1->
         Dim ilorld32 As New System.Windows.Forms.ListViewItem("₭")
         ListViewG1.Items.Add(ilorld32)

@@ -212,7 +212,7 @@ Partial Public Class Form1g
         Dim lvi45 As New ListViewItem("✰")
         ListViewG1.Items.Add(lvi45)
         lvi45.SubItems.Add("2730")
-        lvi45.SubItems.Add("SHADOWED WHITE STAR2704")
+        lvi45.SubItems.Add("SHADOWED WHITE STAR")
         Dim lvi46 As New ListViewItem("✱")
         ListViewG1.Items.Add(lvi46)
         lvi46.SubItems.Add("2731")

@@ -169,7 +169,7 @@ Partial Public Class Form1g
         Dim item28 As New ListViewItem("➄")
         ListViewG1.Items.Add(item28)
         item28.SubItems.Add("2784")
-        item28.SubItems.Add("DINGBAT CIRCLED SANS-SERIF DIGIT FIVE2763 ")
+        item28.SubItems.Add("DINGBAT CIRCLED SANS-SERIF DIGIT FIVE")
 
         Dim item29 As New ListViewItem("➅")
         ListViewG1.Items.Add(item29)
@@ -245,7 +245,7 @@ Partial Public Class Form1g
         item43.SubItems.Add("2793")
         item43.SubItems.Add("DINGBAT NEGATIVE CIRCLED SANS-SERIF NUMBER TEN")
 
-        ' From U+2794 to the end, the rows are arrows and arrowheads.
+        ' From U+2794 to the end, the rows are arrows and arrowheads, but for the heavy plus, minus and division signs.
         Dim item44 As New ListViewItem("➔")
         ListViewG1.Items.Add(item44)
         item44.SubItems.Add("2794")
@@ -253,22 +253,22 @@ Partial Public Class Form1g
         Dim item45 As New ListViewItem("➕")
         ListViewG1.Items.Add(item45)
         item45.SubItems.Add("2795")
-        item45.SubItems.Add("<reserved>mark")
+        item45.SubItems.Add("HEAVY PLUS SIGN")
 
         Dim item46 As New ListViewItem("➖")
         ListViewG1.Items.Add(item46)
-        item46.SubItems.Add("aaa")
-        item46.SubItems.Add("<reserved>mark")
+        item46.SubItems.Add("2796")
+        item46.SubItems.Add("HEAVY MINUS SIGN")
 
         Dim item47 As New ListViewItem("➗")
         ListViewG1.Items.Add(item47)
-        item47.SubItems.Add("aaa")
-        item47.SubItems.Add("<reserved>mark")
+        item47.SubItems.Add("2797")
+        item47.SubItems.Add("HEAVY DIVISION SIGN")
 
         Dim item48 As New ListViewItem("➘")
         ListViewG1.Items.Add(item48)
-        item48.SubItems.Add("aaa")
-        item48.SubItems.Add("HEAVY SOUTH EAST ARROWORNAMENT")
+        item48.SubItems.Add("2798")
+        item48.SubItems.Add("HEAVY SOUTH EAST ARROW")
 
         Dim item49 As New ListViewItem("➙")
         ListViewG1.Items.Add(item49)
@@ -302,7 +302,7 @@ Partial Public Class Form1g
         Dim item55 As New ListViewItem("➟")
         ListViewG1.Items.Add(item55)
         item55.SubItems.Add("279F")
-        item55.SubItems.Add("DASHED TRIANGLE-HEADED RIGHTWARDSARROW")
+        item55.SubItems.Add("DASHED TRIANGLE-HEADED RIGHTWARDS ARROW")
 
         Dim item56 As New ListViewItem("➠")
         ListViewG1.Items.Add(item56)

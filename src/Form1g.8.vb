@@ -228,7 +228,7 @@ Partial Public Class Form1g
         Dim Item41 As New ListViewItem("◈")
         ListViewG1.Items.Add(Item41)
         Item41.SubItems.Add("25C8")
-        Item41.SubItems.Add("WHITE DIAMOND CONTAINING BLACK SMALL")
+        Item41.SubItems.Add("WHITE DIAMOND CONTAINING BLACK SMALL DIAMOND")
 
         Dim Item42 As New ListViewItem("◉")
         ListViewG1.Items.Add(Item42)

@@ -7,13 +7,24 @@ Public Class SymbolTests
         Return list.Items.Cast(Of ListViewItem)().Select(Function(row) row.SubItems(1).Text).ToList()
     End Function
 
-    ''' <summary>Pick a category, pick a symbol: preview, code, name; Insert; the category is remembered.</summary>
+    ''' <summary>Pick a category, pick a symbol: preview, code, name (each row's own); Insert; the category is remembered.</summary>
     <Fact>
     Public Sub Sym2InsertsAPickedSymbolAndRemembersTheCategory()
         OnUI(Sub()
                  Setup()
                  Click(Main.ToolButton8)
                  Dim picker As Form1g = Forms.Form1g
+                 Dim rows As New Dictionary(Of String, String)
+                 For Each index As Integer In {1, 5, 8}
+                     picker.ComboBox1.SelectedIndex = index
+                     For Each row As ListViewItem In picker.ListViewG1.Items
+                         rows(row.Text) = row.SubItems(1).Text & " " & row.SubItems(2).Text
+                     Next
+                 Next
+                 Assert.Equal("21C1 RIGHTWARDS HARPOON WITH BARB DOWNWARDS", rows("⇁"))
+                 Assert.Equal("2797 HEAVY DIVISION SIGN", rows("➗"))
+                 Assert.Equal("03F5 GREEK LUNATE EPSILON SYMBOL", rows("ϵ"))
+                 Assert.Equal("03F6 GREEK REVERSED LUNATE EPSILON SYMBOL", rows("϶"))
                  picker.ComboBox1.SelectedIndex = 1
                  Assert.Equal("2190", picker.ListViewG1.Items(0).SubItems(1).Text)
                  picker.ListViewG1.Items(0).Selected = True
