@@ -322,6 +322,7 @@ Partial Public Class Form1
                          Source.Width, Source.Height,
                          GraphicsUnit.Pixel,
                          xAttributes)
+        xGraph.Dispose() : xAttributes.Dispose() : Inverted.Dispose() : InnerImage.Dispose()
 
         Return ResultImage
 
@@ -364,6 +365,7 @@ Partial Public Class Form1
         xGraph = System.Drawing.Graphics.FromImage(ResultImage)
         xGraph.InterpolationMode = Quality
         xGraph.DrawImage(Source, Dest)
+        xGraph.Dispose()
         Return ResultImage
     End Function
 
@@ -523,8 +525,16 @@ Partial Public Class Form1
             ' ColorButton1.BackColor.
             ColorButton0.BackColor = xColor.Color
             ColorButton1.BackColor = xColor.Color
-            xChange()
+            Try
+                xChange()
+
+            Catch ex As Exception
+
+                OutBoxR1.Text = ""
+
+            End Try
         End If
+        xColor.Dispose()
 
     End Sub
 

@@ -686,7 +686,7 @@ Partial Class Form1
         Me.ToolTip1.SetToolTip(Me.ToolButton3, "Click to get the character corresponding to a particular ASCII value")
         Me.ToolButton3.UseVisualStyleBackColor = True
         'ToolButton2
-        Me.ToolButton2.BackgroundImage = My.Resources.Resources.ToolKeyA_0
+        Me.ToolButton2.BackgroundImage = My.Resources.Resources.ToolAsc_0
         Me.ToolButton2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
         Me.ToolButton2.FlatAppearance.BorderSize = 0
         Me.ToolButton2.FlatStyle = System.Windows.Forms.FlatStyle.Flat

@@ -89,11 +89,17 @@ Public Class Form1d
 
     Private Sub Form1d_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Escape also reaches Form1d_KeyDown2, since both handlers listen to the same KeyDown
-        ' event, and there it falls through to code 0.
+        ' event; there it looks nothing up.
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
 
+    End Sub
+
+    Private Sub Form1d_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        ' Space is looked up like any other key, so it must not also press the focused Close
+        ' button.
+        If e.KeyCode = Keys.Space Then e.Handled = True
     End Sub
 
     Private Sub Form1d_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
@@ -219,6 +225,7 @@ Public Class Form1d
     End Sub
 
     Private Sub Form1d_KeyDown2(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then Exit Sub
         Dim temp As Integer
         Dim y As Integer = 0
         Dim d As String = ""
@@ -260,6 +267,7 @@ Public Class Form1d
 
         ElseIf e.KeyCode = Keys.Space Then
             temp = 32
+            e.Handled = True
         ElseIf e.KeyCode = Keys.Prior Then
             temp = 33
         ElseIf e.KeyCode = Keys.Next Then
@@ -879,7 +887,7 @@ Public Class Form1d
 
         Else
             ' Codes that no branch lists fall through to 0. These include everything below 32
-            ' (Enter, Tab, Backspace, Escape) and anything above 344. The search below then looks
+            ' (Enter, Tab, Backspace) and anything above 344. The search below then looks
             ' for a row whose first column is "0", so whether these keys report a match depends
             ' only on the list contents.
             temp = 0

@@ -173,21 +173,28 @@ Public Class Form1f
         ' The "&H" prefix makes ChrW convert the text as hex, e.g. "270C" becomes 9996.
         Dim HoldC As String = "&H" & OpenString
         ' An empty output box gets no leading newline.
-        If Form1.OutBoxR1.Text <> "" Then
-            If CheckBox1.Checked = True Then
-                ' ChrW throws for text that is not hex or for values above FFFF, such as
-                ' five-digit code points.
-                Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & ChrW(HoldC) & " for " & OpenString
+        Try
+            If Form1.OutBoxR1.Text <> "" Then
+                If CheckBox1.Checked = True Then
+                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & ChrW(HoldC) & " for " & OpenString
+                Else
+                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & ChrW(HoldC)
+                End If
             Else
-                Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & ChrW(HoldC)
+                If CheckBox1.Checked = True Then
+                    Form1.OutBoxR1.Text = ChrW(HoldC) & " for " & OpenString
+                Else
+                    Form1.OutBoxR1.Text = ChrW(HoldC)
+                End If
             End If
-        Else
-            If CheckBox1.Checked = True Then
-                Form1.OutBoxR1.Text = ChrW(HoldC) & " for " & OpenString
-            Else
-                Form1.OutBoxR1.Text = ChrW(HoldC)
-            End If
-        End If
+        Catch ex As Exception
+            ' ChrW throws for text that is not hex or for values above FFFF, such as five-digit
+            ' code points. Nothing is appended and the main window shows its message.
+            Form1.Label0.Text = "No match is found."
+            Form1.Label0.Visible = True
+            Form1.SearchTimer1.Enabled = True
+            Exit Sub
+        End Try
         ' xChange is called only after the text has been appended.
         Form1.xChange()
     End Sub

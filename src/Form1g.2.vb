@@ -221,6 +221,8 @@ Partial Public Class Form1g
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Cleared first so one category's items never show beside those of the last one.
         ListViewG1.Items.Clear()
+        ' Clearing raises no SelectedIndexChanged, so the details and buttons are reset here.
+        ListViewG1_SelectedIndexChanged(ListViewG1, EventArgs.Empty)
 
         ' Index 0 loads nothing and leaves focus on the combo box. Each branch must match the
         ' order of the combo items.

@@ -597,6 +597,7 @@ Partial Public Class Form1g
 
             ' The glyph starts 50 px in from the top-left of the box, so a PictureBox smaller than
             ' that offset plus the glyph shows it clipped or not at all.
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = FView(PictureBox1.Width,
                              PictureBox1.Height,
                              50,
@@ -606,6 +607,7 @@ Partial Public Class Form1g
                              wBrush,
                              50,
                              InterpolationMode.HighQualityBicubic)
+            wFont.Dispose() : wBrush.Dispose()
 
         Catch ex As Exception
             ' Covers no selection and a zero-sized PictureBox, which the Bitmap constructor
@@ -647,8 +649,8 @@ Partial Public Class Form1g
     End Sub
 
     Private Sub InsertButton1_Click(sender As Object, e As EventArgs) Handles InsertButton1.Click
-        ' Column 1 holds the hex code, so the " for " form gives e.g. "⎀ for 2380". A row must be
-        ' selected; with none, SelectedItems(0) throws and the editor text is left unchanged.
+        ' Column 1 holds the hex code, so the " for " form gives e.g. "⎀ for 2380". A row is
+        ' selected, since the button is enabled only while one is.
         Dim ItemName As String = ListViewG1.Items(ListViewG1.SelectedItems(0).Index).SubItems(1).Text
         ' Column 0 is the item's own text, the symbol character itself.
         Dim ItemValue As String = ListViewG1.Items(ListViewG1.SelectedItems(0).Index).SubItems(0).Text

@@ -116,6 +116,7 @@ Public Class Form2
             End If
 
         End With
+        fbd.Dispose()
 
     End Sub
 
@@ -147,6 +148,8 @@ Public Class Form2
             End If
 
             preloadXmlDoc.Save(Form1.settingsxml0)
+            Label0.Visible = True
+            SavedTimer1.Enabled = True
         Catch fie As FileNotFoundException
             MsgBox("Application has encountered an error in reading its file")
             Form1.Enabled = True
@@ -157,8 +160,7 @@ Public Class Form2
             Me.Close()
         Finally
             ' Finally runs on both paths. ReadSettings reloads set003 and set004 from the file.
-            Label0.Visible = True
-            SavedTimer1.Enabled = True
+            ' Only a save that worked shows "Saved" above.
             'READ SETTINGS
             Call ReadSettings()
         End Try

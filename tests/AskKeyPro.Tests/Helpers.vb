@@ -121,6 +121,14 @@ Friend Module Helpers
         target.GetType().GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ''' <summary>A key pressed and let go while target has the focus, as the window system sends it.</summary>
+    Public Sub Press(target As Control, key As Keys)
+        Dim wndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each keyMessage As Integer In {&H100, &H101}
+            wndProc.Invoke(target, {Message.Create(target.Handle, keyMessage, New IntPtr(key), IntPtr.Zero)})
+        Next
+    End Sub
+
     Public Sub Click(control As Object)
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub

@@ -44,6 +44,10 @@ Public Class MainWindowTests
                  Main.OutBoxR1.Text = "Ab"
                  Main.TSizeBox1.Text = "big"
                  Assert.Equal("", Main.OutBoxR1.Text)
+                 Main.OutBoxR1.Text = "Ab"
+                 AnswerDialog("OK")
+                 Click(Main.ColorButton1)
+                 Assert.Equal("", Main.OutBoxR1.Text)
                  Main.TSizeBox1.Text = "14"
              End Sub)
     End Sub

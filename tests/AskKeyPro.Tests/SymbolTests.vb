@@ -37,6 +37,10 @@ Public Class SymbolTests
                  picker.CheckBox1.Checked = False
                  Click(picker.InsertButton1)
                  Assert.Equal("← for 2190" & vbNewLine & "↑", Main.OutBoxR1.Text)
+                 picker.ComboBox1.SelectedIndex = 2
+                 picker.ComboBox1.SelectedIndex = 1
+                 Assert.False(picker.InsertButton1.Enabled)
+                 Assert.False(picker.PrintButton1.Enabled)
 
                  picker.Close()
                  Assert.Equal("1", Main.IndexGBox1.Text)

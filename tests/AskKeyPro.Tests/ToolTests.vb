@@ -102,6 +102,10 @@ Public Class ToolTests
                  Raise(tool, "OnKeyDown", New KeyEventArgs(Keys.A))
                  Raise(tool, "OnKeyDown", New KeyEventArgs(Keys.D1))
                  Assert.Equal("65" & vbNewLine & "49", Main.OutBoxR1.Text)
+                 Raise(tool, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                 Press(tool.CloseButton1, Keys.Space)
+                 Assert.Equal("65" & vbNewLine & "49" & vbNewLine & "32", Main.OutBoxR1.Text)
+                 Assert.True(tool.Visible)
                  tool.Close()
              End Sub)
     End Sub
@@ -131,6 +135,13 @@ Public Class ToolTests
                  tool.CheckBox1.Checked = True
                  tool.InBoxR1.Text = "2665"
                  Click(tool.OkayButton1)
+                 Assert.Equal("☺" & vbNewLine & "♥ for 2665", Main.OutBoxR1.Text)
+                 For Each notACharacter As String In {"zzzz", "1F600"}
+                     tool.InBoxR1.Text = notACharacter
+                     Main.Label0.Visible = False
+                     Click(tool.OkayButton1)
+                     Assert.True(Main.Label0.Visible)
+                 Next
                  Assert.Equal("☺" & vbNewLine & "♥ for 2665", Main.OutBoxR1.Text)
                  tool.Close()
              End Sub)
