@@ -35,9 +35,9 @@ Public Class Form3
 
         PictureBox1.AllowDrop = True
 
-        ' "" or "0" means no saved size. A saved size must lie within 1 to 500, the slider range,
-        ' or setting Value throws.
-        If set016 = "" Or set016 = "0" Then 'size of text
+        ' "" or "0" means no saved size. A saved size outside 1 to 500, the slider range, gets the
+        ' default too, as setting Value would throw.
+        If set016 = "" Or set016 = "0" Or Val(set016) < STrackBar1.Minimum Or Val(set016) > STrackBar1.Maximum Then 'size of text
             SizeBox1.Text = "120"
             STrackBar1.Value = 120
         Else
@@ -517,6 +517,8 @@ Public Class Form3
 
         Grafic.InterpolationMode = Quality
         Grafic.DrawImage(Source, Area)
+        ' Both callers hand in the watermarked copy from WatermarQ1, which nothing else holds.
+        Grafic.Dispose() : Source.Dispose()
 
         Return Target
 
@@ -538,6 +540,7 @@ Public Class Form3
 
         Grafic.DrawString(wText, wFont, wBrush, H, V)
         Grafic.InterpolationMode = Quality
+        Grafic.Dispose() : xBitmap.Dispose()
 
         Return Target
 
@@ -592,6 +595,8 @@ Public Class Form3
                         xSize = 120
                     End If
 
+                    If xBrush IsNot Nothing Then xBrush.Dispose()
+                    If xFont IsNot Nothing Then xFont.Dispose()
                     xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                     ' The size is in points. A size of zero or less makes the Font constructor
                     ' throw, which is caught below.
@@ -600,7 +605,9 @@ Public Class Form3
                     ' The character position is in source-image pixels. Scaling to WidthBox1 x
                     ' HeightBox1 comes after drawing. Loading an image sets those boxes to the
                     ' image size.
+                    Dim previous As Image = Form4.PictureBox1.Image
                     Form4.PictureBox1.Image = Rescale(WatermarQ1(img0, xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic), WidthBox1.Text, HeightBox1.Text, HighQualityBicubic)
+                    If previous IsNot Nothing AndAlso previous IsNot img0 Then previous.Dispose()
 
                 Catch ex As Exception
 
@@ -616,10 +623,14 @@ Public Class Form3
                         xSize = 120
                     End If
 
+                    If xBrush IsNot Nothing Then xBrush.Dispose()
+                    If xFont IsNot Nothing Then xFont.Dispose()
                     xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                     xFont = New Font("Microsoft Sans Serif", xSize)
 
+                    Dim previous As Image = Form4.PictureBox1.Image
                     Form4.PictureBox1.Image = xDraw(xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic)
+                    If previous IsNot Nothing AndAlso previous IsNot img0 Then previous.Dispose()
                 Catch ex As Exception
 
                 End Try
@@ -636,10 +647,14 @@ Public Class Form3
                     xSize = 120
                 End If
 
+                If xBrush IsNot Nothing Then xBrush.Dispose()
+                If xFont IsNot Nothing Then xFont.Dispose()
                 xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                 xFont = New Font("Microsoft Sans Serif", xSize)
 
+                Dim previous As Image = Form4.PictureBox1.Image
                 Form4.PictureBox1.Image = xDraw(xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic)
+                If previous IsNot Nothing AndAlso previous IsNot img0 Then previous.Dispose()
             Catch ex As Exception
 
             End Try
@@ -686,11 +701,11 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' The value must lie within 1 to 500, the slider range, or the assignment throws.
+    ''' The value must lie within 1 to 500, the slider range; other text is left for SizeTimer2.
     ''' </summary>
     Private Sub SizeBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SizeBox1.KeyDown
         If e.KeyCode = Keys.Return Then
-            If IsInteger(SizeBox1.Text) Then
+            If IsInteger(SizeBox1.Text) AndAlso CInt(SizeBox1.Text) >= STrackBar1.Minimum AndAlso CInt(SizeBox1.Text) <= STrackBar1.Maximum Then
                 STrackBar1.Value = CInt(SizeBox1.Text)
                 xChange()
             End If
@@ -716,11 +731,11 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Every 3000 ms the size slider is resynced from the box. Text that is not an integer resets
-    ''' both to 120.
+    ''' Every 3000 ms the size slider is resynced from the box. Text that is not an integer from 1
+    ''' to 500, the slider range, resets both to 120.
     ''' </summary>
     Private Sub SizeTimer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeTimer2.Tick
-        If IsInteger(SizeBox1.Text) Then
+        If IsInteger(SizeBox1.Text) AndAlso CInt(SizeBox1.Text) >= STrackBar1.Minimum AndAlso CInt(SizeBox1.Text) <= STrackBar1.Maximum Then
             STrackBar1.Value = CInt(SizeBox1.Text)
         Else
             SizeBox1.Text = "120"
@@ -808,6 +823,8 @@ Public Class Form3
                         xSize = 120
                     End If
 
+                    If xBrush IsNot Nothing Then xBrush.Dispose()
+                    If xFont IsNot Nothing Then xFont.Dispose()
                     xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                     xFont = New Font("Microsoft Sans Serif", xSize)
 
@@ -822,6 +839,8 @@ Public Class Form3
                         xSize = 120
                     End If
 
+                    If xBrush IsNot Nothing Then xBrush.Dispose()
+                    If xFont IsNot Nothing Then xFont.Dispose()
                     xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                     xFont = New Font("Microsoft Sans Serif", xSize)
 
@@ -829,33 +848,29 @@ Public Class Form3
 
                 End If
 
+                ' Save runs inside the Try, so an error while writing the file is reported too.
+                If ximg IsNot Nothing Then
+                    If Xt = 1 Then
+                        ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Bmp)
+                    ElseIf Xt = 2 Then
+                        ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    ElseIf Xt = 3 Then
+                        ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Png)
+                    ElseIf Xt = 4 Then
+                        ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Tiff)
+                    End If
+                End If
 
+                ' Shown only once the file is written. ExportTimer1 hides the label after 5000 ms.
+                Label6.Visible = True
+                ExportTimer1.Enabled = True
 
             Catch ex As Exception
                 MsgBox("An error has occured.")
 
             Finally
-                ' This runs whether or not rendering failed. ExportTimer1 hides the label after
-                ' 5000 ms.
-                Label6.Visible = True
-                ExportTimer1.Enabled = True
+                Me.Cursor = Cursors.Default
             End Try
-
-            ' Save runs after the Try, so errors while writing the file are not caught there.
-            If ximg IsNot Nothing Then
-                If Xt = 1 Then
-                    ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Bmp)
-                ElseIf Xt = 2 Then
-                    ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Jpeg)
-                ElseIf Xt = 3 Then
-                    ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Png)
-                ElseIf Xt = 4 Then
-                    ximg.Save(myFile, System.Drawing.Imaging.ImageFormat.Tiff)
-                End If
-            End If
-
-
-            Me.Cursor = Cursors.Default
         End If
     End Sub
 

@@ -112,14 +112,14 @@ Public Class Preferences1
         End If
 
         'Character size
-        If set016 = "" Or set016 = "0" Then
+        If set016 = "" Or set016 = "0" Or Val(set016) < TrackBar2.Minimum Or Val(set016) > TrackBar2.Maximum Then
             Me.SizeBox1.Text = "120"
         Else
             Me.SizeBox1.Text = set016
         End If
 
-        ' The text is converted to an integer implicitly, and it must fall within TrackBar2's
-        ' range of 1 to 500 set in the designer.
+        ' The text is converted to an integer implicitly; a saved size outside TrackBar2's range
+        ' of 1 to 500 set in the designer was replaced by 120 above.
         Me.TrackBar2.Value = Me.SizeBox1.Text
 
         'Color button
@@ -256,8 +256,9 @@ Public Class Preferences1
             End If
 
             Dim setting16 As System.Xml.XmlNode = xmlDoc.SelectSingleNode("Data/Set16")
-            ' Size text that is not an integer is saved as 120, the same default that Load uses.
-            If IsInteger(Me.SizeBox1.Text) = True Then
+            ' Size text that is not an integer from 1 to 500 is saved as 120, the same default that
+            ' Load uses.
+            If IsInteger(Me.SizeBox1.Text) = True AndAlso Me.SizeBox1.Text >= TrackBar2.Minimum AndAlso Me.SizeBox1.Text <= TrackBar2.Maximum Then
                 setting16.InnerText = Me.SizeBox1.Text
             Else
                 setting16.InnerText = "120"
@@ -628,12 +629,12 @@ Public Class Preferences1
     End Sub
 
     ''' <summary>
-    ''' Every 3000 ms this pushes the typed size into the slider. Text that is not an integer is
-    ''' reset to 120 within about 3 seconds.
+    ''' Every 3000 ms this pushes the typed size into the slider. Text that is not an integer from
+    ''' 1 to 500, the slider's range, is reset to 120 within about 3 seconds.
     ''' </summary>
     Private Sub SizeTimer1_Tick(sender As Object, e As EventArgs) Handles SizeTimer1.Tick
 
-        If IsInteger(SizeBox1.Text) Then
+        If IsInteger(SizeBox1.Text) AndAlso SizeBox1.Text >= TrackBar2.Minimum AndAlso SizeBox1.Text <= TrackBar2.Maximum Then
             TrackBar2.Value = SizeBox1.Text
 
         Else
@@ -656,9 +657,9 @@ Public Class Preferences1
     Private Sub SizeBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles SizeBox1.KeyDown
 
         ' Enter applies the size at once instead of waiting up to 3 s for SizeTimer1. Text that is
-        ' not an integer is left for the timer to reset.
+        ' not an integer from 1 to 500 is left for the timer to reset.
         If e.KeyCode = Keys.Enter Then
-            If IsInteger(SizeBox1.Text) Then
+            If IsInteger(SizeBox1.Text) AndAlso SizeBox1.Text >= TrackBar2.Minimum AndAlso SizeBox1.Text <= TrackBar2.Maximum Then
                 TrackBar2.Value = SizeBox1.Text
 
             End If

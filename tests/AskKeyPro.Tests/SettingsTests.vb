@@ -129,17 +129,23 @@ Public Class SettingsTests
              End Sub)
     End Sub
 
-    ''' <summary>A size that is not a whole number goes back to 120, in the box and in the file.</summary>
+    ''' <summary>
+    ''' A size that is not a whole number from 1 to 500 goes back to 120: on opening, in the box
+    ''' (Enter leaves it to the timer) and in the file.
+    ''' </summary>
     <Fact>
     Public Sub PreferencesSizeThatIsNotAWholeNumberFallsBackTo120()
         OnUI(Sub()
                  Setup()
+                 B02_Read.set016 = "600"
                  Click(Main.ToolButton1)
-                 Forms.Preferences1.SizeBox1.Text = "12.5"
+                 Assert.Equal("120", Forms.Preferences1.SizeBox1.Text)
+                 Forms.Preferences1.SizeBox1.Text = "600"
+                 Raise(Forms.Preferences1.SizeBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                  Pump(3300)
                  Assert.Equal("120", Forms.Preferences1.SizeBox1.Text)
                  Assert.Equal(120, Forms.Preferences1.TrackBar2.Value)
-                 Forms.Preferences1.SizeBox1.Text = "abc"
+                 Forms.Preferences1.SizeBox1.Text = "600"
                  Click(Forms.Preferences1.OK_Button)
                  Assert.Equal("120", Setting("Set16"))
              End Sub)

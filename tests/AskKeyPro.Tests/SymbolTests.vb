@@ -113,7 +113,9 @@ Public Class SymbolTests
                  Dim alone As List(Of Point) = Drawn(Forms.Form4.PictureBox1.Image)
                  Assert.NotEmpty(alone)
                  Assert.Equal(100, alone.Max(Function(p) CType(Forms.Form4.PictureBox1.Image, Bitmap).GetPixel(p.X, p.Y).A))
+                 Dim before As Image = Forms.Form4.PictureBox1.Image
                  inspector.HScrollBar1.Value = 40
+                 Assert.Throws(Of ArgumentException)(Function() before.Width)
                  Dim moved As List(Of Point) = Drawn(Forms.Form4.PictureBox1.Image)
                  Assert.Equal(alone.Min(Function(p) p.X) + 40, moved.Min(Function(p) p.X))
 
@@ -148,6 +150,17 @@ Public Class SymbolTests
                      Assert.Equal(ImageFormat.Tiff, tiff.RawFormat)
                      Assert.Equal(New Size(200, 100), tiff.Size)
                  End Using
+                 B02_Read.set003 = "/proc"
+                 inspector.Label6.Visible = False
+                 AnswerDialog("Save", Sub() AnswerDialog("OK"))
+                 Click(inspector.ExportToolStripMenuItem)
+                 Assert.False(inspector.Label6.Visible)
+                 Assert.Equal(Cursors.Default, inspector.Cursor)
+
+                 inspector.SizeBox1.Text = "600"
+                 Raise(inspector.SizeBox1, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                 Pump(3300)
+                 Assert.Equal(120, inspector.STrackBar1.Value)
 
                  Click(inspector.ExporSettingsToolStripMenuItem)
                  Pump(300)
