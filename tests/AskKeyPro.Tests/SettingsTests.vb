@@ -137,7 +137,10 @@ Public Class SettingsTests
     Public Sub PreferencesSizeThatIsNotAWholeNumberFallsBackTo120()
         OnUI(Sub()
                  Setup()
-                 B02_Read.set016 = "600"
+                 Dim saved As New Xml.XmlDocument()
+                 saved.Load(Main.settingsxml0)
+                 saved.SelectSingleNode("Data/Set16").InnerText = "600"
+                 saved.Save(Main.settingsxml0)
                  Click(Main.ToolButton1)
                  Assert.Equal("120", Forms.Preferences1.SizeBox1.Text)
                  Forms.Preferences1.SizeBox1.Text = "600"
