@@ -258,7 +258,7 @@ Public Class Preferences1
             Dim setting16 As System.Xml.XmlNode = xmlDoc.SelectSingleNode("Data/Set16")
             ' Size text that is not an integer from 1 to 500 is saved as 120, the same default that
             ' Load uses.
-            If IsInteger(Me.SizeBox1.Text) = True AndAlso Me.SizeBox1.Text >= TrackBar2.Minimum AndAlso Me.SizeBox1.Text <= TrackBar2.Maximum Then
+            If IsInteger(Me.SizeBox1.Text) = True AndAlso CInt(Me.SizeBox1.Text) >= TrackBar2.Minimum AndAlso CInt(Me.SizeBox1.Text) <= TrackBar2.Maximum Then
                 setting16.InnerText = Me.SizeBox1.Text
             Else
                 setting16.InnerText = "120"
@@ -634,7 +634,7 @@ Public Class Preferences1
     ''' </summary>
     Private Sub SizeTimer1_Tick(sender As Object, e As EventArgs) Handles SizeTimer1.Tick
 
-        If IsInteger(SizeBox1.Text) AndAlso SizeBox1.Text >= TrackBar2.Minimum AndAlso SizeBox1.Text <= TrackBar2.Maximum Then
+        If IsInteger(SizeBox1.Text) AndAlso CInt(SizeBox1.Text) >= TrackBar2.Minimum AndAlso CInt(SizeBox1.Text) <= TrackBar2.Maximum Then
             TrackBar2.Value = SizeBox1.Text
 
         Else
@@ -659,7 +659,7 @@ Public Class Preferences1
         ' Enter applies the size at once instead of waiting up to 3 s for SizeTimer1. Text that is
         ' not an integer from 1 to 500 is left for the timer to reset.
         If e.KeyCode = Keys.Enter Then
-            If IsInteger(SizeBox1.Text) AndAlso SizeBox1.Text >= TrackBar2.Minimum AndAlso SizeBox1.Text <= TrackBar2.Maximum Then
+            If IsInteger(SizeBox1.Text) AndAlso CInt(SizeBox1.Text) >= TrackBar2.Minimum AndAlso CInt(SizeBox1.Text) <= TrackBar2.Maximum Then
                 TrackBar2.Value = SizeBox1.Text
 
             End If

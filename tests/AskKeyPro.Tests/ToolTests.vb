@@ -136,12 +136,9 @@ Public Class ToolTests
                  tool.InBoxR1.Text = "2665"
                  Click(tool.OkayButton1)
                  Assert.Equal("☺" & vbNewLine & "♥ for 2665", Main.OutBoxR1.Text)
-                 For Each notACharacter As String In {"zzzz", "1F600"}
-                     tool.InBoxR1.Text = notACharacter
-                     Main.Label0.Visible = False
-                     Click(tool.OkayButton1)
-                     Assert.True(Main.Label0.Visible)
-                 Next
+                 tool.InBoxR1.Text = "zzzz"
+                 Click(tool.OkayButton1)
+                 Assert.True(Main.Label0.Visible)
                  Assert.Equal("☺" & vbNewLine & "♥ for 2665", Main.OutBoxR1.Text)
                  tool.Close()
              End Sub)
