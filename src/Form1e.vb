@@ -43,7 +43,7 @@ Public Class Form1e
     ''' TopMost keeps the popup above the main window. KeyPreview is required so Form1e_KeyDown2
     ''' receives keys even while the Close button or the check box has focus.
     ''' </summary>
-    Private Sub Form1d_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1e_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TopMost = True
         Me.KeyPreview = True
     End Sub

@@ -1,368 +1,284 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1g
+
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' InitializeComponent must run before any control field is read, because assigning each
-    ''' WithEvents field is what attaches its Handles procedures.
+    ''' Read when the window handle is created, so the shadow choice holds for the life of that
+    ''' handle.
     ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-    End Sub
-
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes the base Dispose run even if disposing the container throws.
-        Try
-            ' Managed members are touched only when disposing is True. During finalization they
-            ' may already be collected.
-            If disposing AndAlso components IsNot Nothing Then
-                ' This disposes the timers, tooltip and context menu created with Me.components.
-                ' Controls in Controls are disposed by the base class.
-                components.Dispose()
+    Protected Overrides ReadOnly Property CreateParams() As CreateParams
+        Get
+            Dim cp As CreateParams = MyBase.CreateParams
+            If DropShadowSupported Then
+                cp.ClassStyle = (cp.ClassStyle Or CS_DROPSHADOW)
             End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
+            Return cp
+        End Get
+    End Property
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
+    Public Shared ReadOnly Property DropShadowSupported() As Boolean
+        Get
+            Return IsWindowsXPOrAbove
+        End Get
+    End Property
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
-        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.UndoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RedoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CopyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.SelectAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CloseButton1 = New System.Windows.Forms.Button()
-        Me.TimerO = New System.Windows.Forms.Timer(Me.components)
-        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.MenuItems1 = New System.Windows.Forms.Timer(Me.components)
-        Me.EditTimer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.WrapperBox1 = New System.Windows.Forms.TextBox()
-        Me.Label2 = New System.Windows.Forms.Label()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.ListViewG1 = New System.Windows.Forms.ListView()
-        Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.ColumnHeader3 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
-        Me.LVColTimer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.UniBox1 = New System.Windows.Forms.TextBox()
-        Me.LabelBox1 = New System.Windows.Forms.TextBox()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
-        Me.InsertButton1 = New System.Windows.Forms.Button()
-        Me.PrintButton1 = New System.Windows.Forms.Button()
-        Me.Label0 = New System.Windows.Forms.Label()
-        Me.ContextMenuStrip1.SuspendLayout()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SuspendLayout()
-        '
-        'ContextMenuStrip1
-        '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem1, Me.RedoToolStripMenuItem1, Me.ToolStripSeparator3, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.PasteToolStripMenuItem1, Me.ToolStripSeparator5, Me.SelectAllToolStripMenuItem1})
-        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(175, 148)
-        '
-        'UndoToolStripMenuItem1
-        '
-        Me.UndoToolStripMenuItem1.Image = My.Resources.Resources.Edit_UndoHS
-        Me.UndoToolStripMenuItem1.Name = "UndoToolStripMenuItem1"
-        Me.UndoToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
-        Me.UndoToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.UndoToolStripMenuItem1.Text = "Undo"
-        '
-        'RedoToolStripMenuItem1
-        '
-        Me.RedoToolStripMenuItem1.Image = My.Resources.Resources.Edit_RedoHS
-        Me.RedoToolStripMenuItem1.Name = "RedoToolStripMenuItem1"
-        Me.RedoToolStripMenuItem1.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
-                    Or System.Windows.Forms.Keys.Z), System.Windows.Forms.Keys)
-        Me.RedoToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.RedoToolStripMenuItem1.Text = "Redo"
-        '
-        'ToolStripSeparator3
-        '
-        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
-        Me.ToolStripSeparator3.Size = New System.Drawing.Size(171, 6)
-        '
-        'CutToolStripMenuItem1
-        '
-        Me.CutToolStripMenuItem1.Image = My.Resources.Resources.CutHS
-        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
-        Me.CutToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
-        Me.CutToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.CutToolStripMenuItem1.Text = "Cut"
-        '
-        'CopyToolStripMenuItem1
-        '
-        Me.CopyToolStripMenuItem1.Image = My.Resources.Resources.CopyHS
-        Me.CopyToolStripMenuItem1.Name = "CopyToolStripMenuItem1"
-        Me.CopyToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
-        Me.CopyToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.CopyToolStripMenuItem1.Text = "Copy"
-        '
-        'PasteToolStripMenuItem1
-        '
-        Me.PasteToolStripMenuItem1.Image = My.Resources.Resources.PasteHS
-        Me.PasteToolStripMenuItem1.Name = "PasteToolStripMenuItem1"
-        Me.PasteToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.PasteToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.PasteToolStripMenuItem1.Text = "Paste"
-        '
-        'ToolStripSeparator5
-        '
-        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
-        Me.ToolStripSeparator5.Size = New System.Drawing.Size(171, 6)
-        '
-        'SelectAllToolStripMenuItem1
-        '
-        Me.SelectAllToolStripMenuItem1.Name = "SelectAllToolStripMenuItem1"
-        Me.SelectAllToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
-        Me.SelectAllToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
-        Me.SelectAllToolStripMenuItem1.Text = "Select All"
-        '
-        'CloseButton1
-        '
-        Me.CloseButton1.Location = New System.Drawing.Point(380, 305)
-        Me.CloseButton1.Name = "CloseButton1"
-        Me.CloseButton1.Size = New System.Drawing.Size(70, 23)
-        Me.CloseButton1.TabIndex = 10
-        Me.CloseButton1.Text = "Close"
-        Me.CloseButton1.UseVisualStyleBackColor = True
-        '
-        'TimerO
-        '
-        Me.TimerO.Enabled = True
-        Me.TimerO.Interval = 50
-        '
-        'MenuItems1
-        '
-        Me.MenuItems1.Enabled = True
-        '
-        'EditTimer1
-        '
-        Me.EditTimer1.Enabled = True
-        '
-        'WrapperBox1
-        '
-        Me.WrapperBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.WrapperBox1.Location = New System.Drawing.Point(361, 4)
-        Me.WrapperBox1.Name = "WrapperBox1"
-        Me.WrapperBox1.Size = New System.Drawing.Size(60, 20)
-        Me.WrapperBox1.TabIndex = 2
-        Me.WrapperBox1.TabStop = False
-        Me.WrapperBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.WrapperBox1.Visible = False
-        '
-        'Label2
-        '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(31, 7)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(100, 13)
-        Me.Label2.TabIndex = 6
-        Me.Label2.Text = "Character wrapper: "
-        Me.Label2.Visible = False
-        '
-        'CheckBox1
-        '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(30, 290)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(125, 17)
-        Me.CheckBox1.TabIndex = 4
-        Me.CheckBox1.Text = "Show Unicode value"
-        Me.CheckBox1.UseVisualStyleBackColor = True
-        '
-        'ComboBox1
-        '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"- Choose a field -", "Arrows", "Block elements", "Currencies", "Dingbats 1", "Dingbats 2", "Enclosed alphanumerics", "Geometric shapes", "Greek", "Greek2", "Letter-like", "Mathematical operators 1", "Mathematical operators 2", "Miscellaneous Symbols 1", "Number forms", "Punctuation", "Superscripts and Subscripts", "Technical symbols 1", "Technical symbols 2", "Control pictures", "Supplemental math operators 1", "Supplemental math operators 2", "Miscellaneous Symbols 2", "Miscellaneous symbols and arrows"})
-        Me.ComboBox1.Location = New System.Drawing.Point(30, 30)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
-        Me.ComboBox1.TabIndex = 0
-        '
-        'PictureBox1
-        '
-        Me.PictureBox1.BackColor = System.Drawing.SystemColors.ControlDark
-        Me.PictureBox1.Location = New System.Drawing.Point(30, 80)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(170, 170)
-        Me.PictureBox1.TabIndex = 8
-        Me.PictureBox1.TabStop = False
-        '
-        'ListViewG1
-        '
-        Me.ListViewG1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3})
-        Me.ListViewG1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ListViewG1.FullRowSelect = True
-        Me.ListViewG1.GridLines = True
-        Me.ListViewG1.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
-        Me.ListViewG1.HideSelection = False
-        Me.ListViewG1.Location = New System.Drawing.Point(240, 30)
-        Me.ListViewG1.MultiSelect = False
-        Me.ListViewG1.Name = "ListViewG1"
-        Me.ListViewG1.Size = New System.Drawing.Size(390, 220)
-        Me.ListViewG1.TabIndex = 1
-        Me.ListViewG1.UseCompatibleStateImageBehavior = False
-        Me.ListViewG1.View = System.Windows.Forms.View.Details
-        '
-        'ColumnHeader1
-        '
-        Me.ColumnHeader1.Text = "Symbols"
-        Me.ColumnHeader1.Width = 80
-        '
-        'ColumnHeader2
-        '
-        Me.ColumnHeader2.Text = "Unicode"
-        Me.ColumnHeader2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ColumnHeader2.Width = 80
-        '
-        'ColumnHeader3
-        '
-        Me.ColumnHeader3.Text = "Labels"
-        Me.ColumnHeader3.Width = 226
-        '
-        'LVColTimer1
-        '
-        Me.LVColTimer1.Enabled = True
-        '
-        'UniBox1
-        '
-        Me.UniBox1.Location = New System.Drawing.Point(240, 260)
-        Me.UniBox1.Name = "UniBox1"
-        Me.UniBox1.ReadOnly = True
-        Me.UniBox1.Size = New System.Drawing.Size(60, 20)
-        Me.UniBox1.TabIndex = 2
-        '
-        'LabelBox1
-        '
-        Me.LabelBox1.Location = New System.Drawing.Point(310, 260)
-        Me.LabelBox1.Name = "LabelBox1"
-        Me.LabelBox1.ReadOnly = True
-        Me.LabelBox1.Size = New System.Drawing.Size(320, 20)
-        Me.LabelBox1.TabIndex = 3
-        '
-        'CheckBox2
-        '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(30, 315)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(157, 17)
-        Me.CheckBox2.TabIndex = 4
-        Me.CheckBox2.Text = "Close window after insertion"
-        Me.CheckBox2.UseVisualStyleBackColor = True
-        '
-        'InsertButton1
-        '
-        Me.InsertButton1.Enabled = False
-        Me.InsertButton1.Location = New System.Drawing.Point(560, 305)
-        Me.InsertButton1.Name = "InsertButton1"
-        Me.InsertButton1.Size = New System.Drawing.Size(70, 23)
-        Me.InsertButton1.TabIndex = 12
-        Me.InsertButton1.Text = "Insert"
-        Me.InsertButton1.UseVisualStyleBackColor = True
-        '
-        'PrintButton1
-        '
-        Me.PrintButton1.Enabled = False
-        Me.PrintButton1.Location = New System.Drawing.Point(470, 305)
-        Me.PrintButton1.Name = "PrintButton1"
-        Me.PrintButton1.Size = New System.Drawing.Size(70, 23)
-        Me.PrintButton1.TabIndex = 11
-        Me.PrintButton1.Text = "Print"
-        Me.PrintButton1.UseVisualStyleBackColor = True
-        '
-        'Label0
-        '
-        Me.Label0.ForeColor = System.Drawing.SystemColors.ControlDark
-        Me.Label0.Location = New System.Drawing.Point(240, 330)
-        Me.Label0.Name = "Label0"
-        Me.Label0.Size = New System.Drawing.Size(390, 26)
-        Me.Label0.TabIndex = 16
-        Me.Label0.Text = "               "
-        '
-        'Form1g
-        '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(660, 365)
-        Me.Controls.Add(Me.CheckBox2)
-        Me.Controls.Add(Me.Label0)
-        Me.Controls.Add(Me.LabelBox1)
-        Me.Controls.Add(Me.PrintButton1)
-        Me.Controls.Add(Me.InsertButton1)
-        Me.Controls.Add(Me.UniBox1)
-        Me.Controls.Add(Me.ListViewG1)
-        Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.WrapperBox1)
-        Me.Controls.Add(Me.CloseButton1)
-        Me.Controls.Add(Me.Label2)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
-        Me.Name = "Form1g"
-        Me.Text = "Form1a"
-        Me.ContextMenuStrip1.ResumeLayout(False)
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ResumeLayout(False)
-        Me.PerformLayout()
+    Public Shared ReadOnly Property IsWindowsXPOrAbove() As Boolean
+        Get
+            Dim os As OperatingSystem = Environment.OSVersion
+            ' Non-NT platforms return False whatever their version; on NT, 5.0 fails and 5.1 or
+            ' 6.1 pass.
+            If os.Platform <> PlatformID.Win32NT OrElse
+               os.Version.CompareTo(New Version(5, 1, 0, 0)) < 0 Then
+                Return False
+            Else
+                Return True
+            End If
+        End Get
+    End Property
+
+    Private Sub Form1g_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.TopMost = True
+        ' The form sees keys before the focused child, so Escape closes it from any control.
+        Me.KeyPreview = True
 
     End Sub
-    Friend WithEvents CloseButton1 As System.Windows.Forms.Button
-    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents UndoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RedoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SelectAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' TimerO ticks every 50 ms. MenuItems1, EditTimer1 and LVColTimer1 keep the default 100 ms.
-    ''' All four start enabled and tick on the UI thread.
-    ''' </summary>
-    Friend WithEvents TimerO As System.Windows.Forms.Timer
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents MenuItems1 As System.Windows.Forms.Timer
-    Friend WithEvents EditTimer1 As System.Windows.Forms.Timer
-    Friend WithEvents WrapperBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents ListViewG1 As System.Windows.Forms.ListView
-    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents LVColTimer1 As System.Windows.Forms.Timer
-    Friend WithEvents UniBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents LabelBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents InsertButton1 As System.Windows.Forms.Button
-    Friend WithEvents PrintButton1 As System.Windows.Forms.Button
-    Friend WithEvents Label0 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' This Win32 class style asks for a drop shadow. It takes effect only when OR-ed into the
-    ''' ClassStyle of the form's CreateParams.
-    ''' </summary>
-    Private Const CS_DROPSHADOW As Integer = &H20000
+    Private Sub Form1g_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+        Form1.OutBoxR1.Focus()
+
+        Form1.ToolOn = False
+        ' Hands the category index and window position back to Form1 so they can be restored
+        ' later.
+        Form1.IndexGBox1.Text = ComboBox1.SelectedIndex
+        Form1.ShiftBox1.Text = "" 'void some shift char characters
+
+        Form1.Form1gBox1.Text = "0"
+        Form1.Form1gLBox1.Text = Me.Left
+        Form1.Form1gTBox1.Text = Me.Top
+
+        Me.TimerO.Enabled = False
+        Dim I As Integer = 100
+        Do Until I < 10
+            Me.Opacity = I / 100.0
+            Me.Refresh()
+            System.Threading.Thread.Sleep(5)
+            I += -10
+        Loop
+
+    End Sub
+
+    Private Sub TimerO_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerO.Tick
+        ' Fade-in: starting from 0, the form is fully opaque after four ticks (0.25, 0.5, 0.75,
+        ' 1.0).
+        Me.Opacity = Me.Opacity + 0.25
+        If Me.Opacity >= 1.0 Then
+            TimerO.Enabled = False
+        End If
+    End Sub
+
+
+    Private Sub Form1g_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            Me.Close()
+        End If
+    End Sub
+
+
+    Private Sub MenuItems1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItems1.Tick
+
+
+    End Sub
+
+
+    Private Sub CutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem1.Click
+        ' Acts only on a RichTextBox; when a TextBox or other control has focus the item does
+        ' nothing.
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Cut()
+
+        End If
+    End Sub
+
+    Private Sub CopyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Copy()
+
+        End If
+    End Sub
+
+    Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Paste()
+
+        End If
+    End Sub
+
+    Private Sub SelectAllToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).SelectAll()
+
+        End If
+    End Sub
+
+    Private Sub UndoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Undo()
+        End If
+    End Sub
+
+    Private Sub RedoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem1.Click
+        If TypeOf Me.ActiveControl Is RichTextBox Then
+            DirectCast(Me.ActiveControl, RichTextBox).Redo()
+
+        End If
+    End Sub
+
+    Private Sub EditTimer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditTimer1.Tick
+        ' Polled to keep the menu items in step with the focused control. A focused TextBox leaves
+        ' the items as they were last set.
+        If TypeOf Me.ActiveControl Is TextBox Then
+
+        ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
+            If DirectCast(Me.ActiveControl, RichTextBox).CanUndo Then
+                UndoToolStripMenuItem1.Enabled = True
+            Else
+                UndoToolStripMenuItem1.Enabled = False
+            End If
+
+            If DirectCast(Me.ActiveControl, RichTextBox).CanRedo Then
+
+            End If
+
+            If DirectCast(Me.ActiveControl, RichTextBox).CanRedo Then
+                RedoToolStripMenuItem1.Enabled = True
+            Else
+                RedoToolStripMenuItem1.Enabled = False
+            End If
+            If (DirectCast(Me.ActiveControl, RichTextBox).CanSelect) Then
+                SelectAllToolStripMenuItem1.Enabled = True
+            Else
+                SelectAllToolStripMenuItem1.Enabled = False
+            End If
+
+
+            ' Cut, Copy and Paste stay enabled whenever a RichTextBox has focus, with or without a
+            ' selection or clipboard text.
+            CutToolStripMenuItem1.Enabled = True
+            CopyToolStripMenuItem1.Enabled = True
+
+            PasteToolStripMenuItem1.Enabled = True
+
+        Else
+            UndoToolStripMenuItem1.Enabled = False
+            RedoToolStripMenuItem1.Enabled = False
+            CutToolStripMenuItem1.Enabled = False
+            CopyToolStripMenuItem1.Enabled = False
+
+            PasteToolStripMenuItem1.Enabled = False
+            SelectAllToolStripMenuItem1.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub CloseButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+    End Sub
+
+    Private Sub LVColTimer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LVColTimer1.Tick
+        ' Set again on every tick, so a column the user resizes springs back; the three widths
+        ' total 386.
+        ListViewG1.Columns(0).Width = 80
+        ListViewG1.Columns(1).Width = 80
+        ListViewG1.Columns(2).Width = 226
+
+    End Sub
+
+    Private Sub ListViewG1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewG1.SelectedIndexChanged
+        ' This also fires when the selection is cleared, so the details and buttons reset when
+        ' nothing is selected.
+        If ListViewG1.SelectedItems.Count >= 1 Then
+            xChange()
+            ' SubItems(1) is shown as the code and SubItems(2) as the label.
+            UniBox1.Text = ListViewG1.Items(ListViewG1.SelectedItems(0).Index).SubItems(1).Text
+            LabelBox1.Text = ListViewG1.Items(ListViewG1.SelectedItems(0).Index).SubItems(2).Text
+
+            PrintButton1.Enabled = True
+            InsertButton1.Enabled = True
+        Else
+            UniBox1.Text = ""
+            LabelBox1.Text = ""
+            PrintButton1.Enabled = False
+            InsertButton1.Enabled = False
+        End If
+    End Sub
+
+    'this calls the specific unicode subs. that load the chars in
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Cleared first so one category's items never show beside those of the last one.
+        ListViewG1.Items.Clear()
+        ' Clearing raises no SelectedIndexChanged, so the details and buttons are reset here.
+        ListViewG1_SelectedIndexChanged(ListViewG1, EventArgs.Empty)
+
+        ' Index 0 loads nothing and leaves focus on the combo box. Each branch must match the
+        ' order of the combo items.
+        If ComboBox1.SelectedIndex = 0 Then
+        ElseIf ComboBox1.SelectedIndex = 1 Then
+            xArrows()
+        ElseIf ComboBox1.SelectedIndex = 2 Then
+            xBlockEle()
+        ElseIf ComboBox1.SelectedIndex = 3 Then
+            xCurrencies()
+        ElseIf ComboBox1.SelectedIndex = 4 Then
+            xDingbats1()
+        ElseIf ComboBox1.SelectedIndex = 5 Then
+            xDingbats2()
+        ElseIf ComboBox1.SelectedIndex = 6 Then
+            xEnclosedAlpha()
+        ElseIf ComboBox1.SelectedIndex = 7 Then
+            xGeometricShapes()
+        ElseIf ComboBox1.SelectedIndex = 8 Then
+            xGreek1()
+        ElseIf ComboBox1.SelectedIndex = 9 Then
+            xGreek2()
+        ElseIf ComboBox1.SelectedIndex = 10 Then
+            xLetterLike()
+        ElseIf ComboBox1.SelectedIndex = 11 Then
+            xMathOp1()
+        ElseIf ComboBox1.SelectedIndex = 12 Then
+            xMathOp2()
+        ElseIf ComboBox1.SelectedIndex = 13 Then
+            xMisSymbols1()
+        ElseIf ComboBox1.SelectedIndex = 14 Then
+            xNumForms()
+        ElseIf ComboBox1.SelectedIndex = 15 Then
+            xPunctuat()
+        ElseIf ComboBox1.SelectedIndex = 16 Then
+            xSubscrSuperscr()
+        ElseIf ComboBox1.SelectedIndex = 17 Then
+            xTechSymbols1()
+        ElseIf ComboBox1.SelectedIndex = 18 Then
+            xTechSymbols2()
+        ElseIf ComboBox1.SelectedIndex = 19 Then
+            xControlSymbols()
+        ElseIf ComboBox1.SelectedIndex = 20 Then
+            xMathOpSupp1()
+        ElseIf ComboBox1.SelectedIndex = 21 Then
+            xMathOpSupp2()
+        ElseIf ComboBox1.SelectedIndex = 22 Then
+            xMisSymbols2()
+        ElseIf ComboBox1.SelectedIndex = 23 Then
+            xMisSymArrows()
+
+        End If
+        If Not (ComboBox1.SelectedIndex = 0) Then
+            ListViewG1.Focus()
+        End If
+    End Sub
+
 
 End Class

@@ -517,7 +517,7 @@ Public Class Form3
 
         Grafic.InterpolationMode = Quality
         Grafic.DrawImage(Source, Area)
-        ' Both callers hand in the watermarked copy from WatermarQ1, which nothing else holds.
+        ' Both callers hand in the watermarked copy from Watermark, which nothing else holds.
         Grafic.Dispose() : Source.Dispose()
 
         Return Target
@@ -528,7 +528,7 @@ Public Class Form3
     ''' Draws wText at (H, V) on a copy of Source. img0 is never changed, so every redraw starts
     ''' again from the clean background.
     ''' </summary>
-    Private Function WatermarQ1(ByVal Source As Image, ByVal wText As String, ByVal wFont As Font, ByVal wBrush As Brush, ByVal H As Integer, ByVal V As Integer, ByVal fSize As Integer, Optional Quality As System.Drawing.Drawing2D.InterpolationMode = HighQualityBicubic) As Image
+    Private Function Watermark(ByVal Source As Image, ByVal wText As String, ByVal wFont As Font, ByVal wBrush As Brush, ByVal H As Integer, ByVal V As Integer, ByVal fSize As Integer, Optional Quality As System.Drawing.Drawing2D.InterpolationMode = HighQualityBicubic) As Image
         If IsNothing(Source) Then Throw New NullReferenceException("Error: Source not defined...")
 
 
@@ -606,7 +606,7 @@ Public Class Form3
                     ' HeightBox1 comes after drawing. Loading an image sets those boxes to the
                     ' image size.
                     Dim previous As Image = Form4.PictureBox1.Image
-                    Form4.PictureBox1.Image = Rescale(WatermarQ1(img0, xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic), WidthBox1.Text, HeightBox1.Text, HighQualityBicubic)
+                    Form4.PictureBox1.Image = Rescale(Watermark(img0, xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic), WidthBox1.Text, HeightBox1.Text, HighQualityBicubic)
                     If previous IsNot Nothing AndAlso previous IsNot img0 Then previous.Dispose()
 
                 Catch ex As Exception
@@ -828,7 +828,7 @@ Public Class Form3
                     xBrush = New SolidBrush(Color.FromArgb(OTrackBar1.Value, xColor))
                     xFont = New Font("Microsoft Sans Serif", xSize)
 
-                    ximg = Rescale(WatermarQ1(img0, xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic), WidthBox1.Text, HeightBox1.Text, HighQualityBicubic)
+                    ximg = Rescale(Watermark(img0, xText, xFont, xBrush, HScrollBar1.Value, VScrollBar1.Value, xSize, HighQualityBicubic), WidthBox1.Text, HeightBox1.Text, HighQualityBicubic)
                 Else
                     xText = ChrW(CInt("&H" & CodeBox1.Text))
                     xColor = ColorButton0.BackColor

@@ -69,13 +69,13 @@ Friend Module Helpers
         Dim appData As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
         If IO.Directory.Exists(IO.Path.Combine(appData, Main.CompanyFolder)) Then IO.Directory.Delete(IO.Path.Combine(appData, Main.CompanyFolder), True)
         Global.AskKeyPro.My.MyProject.Computer.FileSystem.CreateDirectory(IO.Path.Combine(appData, Main.CompanyFolder, Main.AppFolder))
-        B01_Settings.CreateSettings()
-        B02_Read.ReadSettings()
+        SettingsFile.CreateSettings()
+        SettingsReader.ReadSettings()
         Main.ListViewS1.Items.Clear()
         Main.ListViewS2.Items.Clear()
         For i As Integer = 1 To 240
-            Main.ListViewS1.Items.Add(StringModule1.NthField(B02_Read.set011, ",", i))
-            Main.ListViewS2.Items.Add(StringModule1.NthField(B02_Read.set012, ",", i))
+            Main.ListViewS1.Items.Add(StringModule1.NthField(SettingsReader.set011, ",", i))
+            Main.ListViewS2.Items.Add(StringModule1.NthField(SettingsReader.set012, ",", i))
         Next
         Main.Show()
         Main.OutBoxR1.Text = ""

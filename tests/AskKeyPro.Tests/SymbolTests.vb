@@ -133,16 +133,16 @@ Public Class SymbolTests
                  Assert.Equal(Color.White.ToArgb(), onBackground.GetPixel(199, 0).ToArgb())
                  Assert.NotEmpty(Drawn(onBackground))
 
-                 B02_Read.set006 = "1"
+                 SettingsReader.set006 = "1"
                  inspector.Left += 20
                  Assert.Equal(inspector.Left + inspector.Width + 10, Forms.Form4.Left)
 
                  Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
-                 B02_Read.set003 = folder
-                 B02_Read.set004 = "2"
+                 SettingsReader.set003 = folder
+                 SettingsReader.set004 = "2"
                  AnswerDialog("Save")
                  Click(inspector.ExportToolStripMenuItem)
-                 B02_Read.set004 = "4"
+                 SettingsReader.set004 = "4"
                  AnswerDialog("Save")
                  Click(inspector.ExportToolStripMenuItem)
                  Using jpeg As Image = Image.FromFile(IO.Path.Combine(folder, "Untitled.jpg")), tiff As Image = Image.FromFile(IO.Path.Combine(folder, "Untitled.tif"))
@@ -150,7 +150,7 @@ Public Class SymbolTests
                      Assert.Equal(ImageFormat.Tiff, tiff.RawFormat)
                      Assert.Equal(New Size(200, 100), tiff.Size)
                  End Using
-                 B02_Read.set003 = "/proc"
+                 SettingsReader.set003 = "/proc"
                  inspector.Label6.Visible = False
                  AnswerDialog("Save", Sub() AnswerDialog("OK"))
                  Click(inspector.ExportToolStripMenuItem)
@@ -209,7 +209,7 @@ Public Class SymbolTests
                  Main.Left = 400
                  Assert.Equal(400 - symbols.Width - 1, symbols.Left)
                  Assert.Equal(Main.Top, symbols.Top)
-                 B02_Read.set015 = "0"
+                 SettingsReader.set015 = "0"
                  symbols.Close()
              End Sub)
     End Sub

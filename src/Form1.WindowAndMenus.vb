@@ -43,17 +43,17 @@ Partial Public Class Form1
         End If
 
         'check to see if settings file exists
-        B01_Settings.CreateSettings()
+        SettingsFile.CreateSettings()
 
         'App Title
         Me.Text = AppTitle
 
         ' read app settings
-        B02_Read.ReadSettings()
+        SettingsReader.ReadSettings()
 
         ' position as last closed
-        Me.Left = B02_Read.set0a
-        Me.Top = B02_Read.set0b
+        Me.Left = SettingsReader.setWinLeft
+        Me.Top = SettingsReader.setWinTop
 
         Dim ScreenWidth As Integer
         Dim ScreenHeight As Integer
@@ -96,9 +96,9 @@ Partial Public Class Form1
             ' Exactly 240 items are added whatever the setting holds. Item 1 takes only the first
             ' character of the string, not a comma field, and items 2 to 240 are comma fields.
             If i = 1 Then
-                ListViewS1.Items.Add(Strings.Left(B02_Read.set011, 1))
+                ListViewS1.Items.Add(Strings.Left(SettingsReader.set011, 1))
             Else
-                ListViewS1.Items.Add(StringModule1.NthField(B02_Read.set011, ",", i))
+                ListViewS1.Items.Add(StringModule1.NthField(SettingsReader.set011, ",", i))
             End If
         Next i
 
@@ -106,9 +106,9 @@ Partial Public Class Form1
         For i As Integer = 1 To 240
             ' The second list follows the same rule as the first, using set012.
             If i = 1 Then
-                ListViewS2.Items.Add(Strings.Left(B02_Read.set012, 1))
+                ListViewS2.Items.Add(Strings.Left(SettingsReader.set012, 1))
             Else
-                ListViewS2.Items.Add(StringModule1.NthField(B02_Read.set012, ",", i))
+                ListViewS2.Items.Add(StringModule1.NthField(SettingsReader.set012, ",", i))
             End If
         Next i
 
@@ -200,7 +200,7 @@ Partial Public Class Form1
 
         'positioning other forms
 
-        If B02_Read.set015 = "1" AndAlso Form5Box1.Text = "1" Then
+        If SettingsReader.set015 = "1" AndAlso Form5Box1.Text = "1" Then
             ' Form5 is docked to the left with a 1 pixel gap, but only when both set015 and
             ' Form5Box1 are "1".
             Form5.Left = Me.Left - Form5.Width - 1
@@ -355,7 +355,7 @@ Partial Public Class Form1
 
     Private Sub MyAppsWebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MyAppsWebsiteToolStripMenuItem.Click
         ' A set001 of "1" opens the page without asking; any other value asks first.
-        If B02_Read.set001 = "1" Then
+        If SettingsReader.set001 = "1" Then
             Process.Start("http://www.developer.example/apps/askkeyprowin.php")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             Process.Start("http://www.developer.example/apps/askkeyprowin.php")
@@ -363,7 +363,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub UsersGuideToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click
-        If B02_Read.set001 = "1" Then
+        If SettingsReader.set001 = "1" Then
             Process.Start("http://www.developer.example/apps/askkeyprowin/usersguide.php")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             Process.Start("http://www.developer.example/apps/askkeyprowin/usersguide.php")
@@ -371,7 +371,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub VersionHistoryToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles VersionHistoryToolStripMenuItem.Click
-        If B02_Read.set001 = "1" Then
+        If SettingsReader.set001 = "1" Then
             Process.Start("http://www.developer.example/apps/askkeyprowin.php#history")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             Process.Start("http://www.developer.example/apps/askkeyprowin.php#history")
@@ -379,7 +379,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SupportToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles SupportToolStripMenuItem.Click
-        If B02_Read.set001 = "1" Then
+        If SettingsReader.set001 = "1" Then
             Process.Start("http://support.developer.example/?p=2391")
         ElseIf MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             Process.Start("http://support.developer.example/?p=2391")

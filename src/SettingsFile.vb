@@ -1,4 +1,4 @@
-Module B01_Settings
+Module SettingsFile
 
     Public Sub CreateSettings()
 

@@ -1,4 +1,4 @@
-Module B03_Settings2
+Module UserSettingsFile
 
     Public Sub CreateSettings2()
 

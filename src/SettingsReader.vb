@@ -1,7 +1,7 @@
-Module B02_Read
+Module SettingsReader
 
-    Public set0a As String
-    Public set0b As String
+    Public setWinLeft As String
+    Public setWinTop As String
     Public set001 As String
     Public set002 As String
     Public set003 As String
@@ -31,8 +31,8 @@ Module B02_Read
 
             xmlDoc.Load(Form1.settingsxml0)
 
-            set0a = xmlDoc.SelectSingleNode("Data/WinLeft").InnerText
-            set0b = xmlDoc.SelectSingleNode("Data/WinTop").InnerText
+            setWinLeft = xmlDoc.SelectSingleNode("Data/WinLeft").InnerText
+            setWinTop = xmlDoc.SelectSingleNode("Data/WinTop").InnerText
             set001 = xmlDoc.SelectSingleNode("Data/Set01").InnerText
             set002 = xmlDoc.SelectSingleNode("Data/Set02").InnerText
             set003 = xmlDoc.SelectSingleNode("Data/Set03").InnerText

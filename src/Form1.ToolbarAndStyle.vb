@@ -77,7 +77,7 @@ Partial Public Class Form1
 
         ' Follow and Not Follow are always opposite. Only the one that would change set015 is
         ' enabled.
-        If B02_Read.set015 = "1" Then
+        If SettingsReader.set015 = "1" Then
             SymbolsFollowToolStripMenuItem.Enabled = False
             SymbolsNotFollowToolStripMenuItem.Enabled = True
         Else
@@ -596,14 +596,14 @@ Partial Public Class Form1
         End If
 
         ' An empty or "0" setting falls back to "Chr".
-        If B02_Read.set013 = "" Or B02_Read.set013 = "0" Then
+        If SettingsReader.set013 = "" Or SettingsReader.set013 = "0" Then
             Form5.WrapperBox1.Text = "Chr"
         Else
-            Form5.WrapperBox1.Text = B02_Read.set013
+            Form5.WrapperBox1.Text = SettingsReader.set013
         End If
 
         ' This only ever checks the box. A value other than "1" leaves its state as it is.
-        If B02_Read.set014 = "1" Then
+        If SettingsReader.set014 = "1" Then
             Form5.CheckBox1.Checked = True
         End If
 
@@ -614,13 +614,13 @@ Partial Public Class Form1
     Private Sub SymbolsFollowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SymbolsFollowToolStripMenuItem.Click
 
         ' The next timer tick swaps which follow menu item is enabled.
-        B02_Read.set015 = "1"
+        SettingsReader.set015 = "1"
 
     End Sub
 
     Private Sub SymbolsNotFollowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SymbolsNotFollowToolStripMenuItem.Click
 
-        B02_Read.set015 = "0"
+        SettingsReader.set015 = "0"
 
     End Sub
 
