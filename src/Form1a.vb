@@ -169,52 +169,52 @@ Partial Public Class Form1a
 
     Private Sub OkayButton1_Click(sender As System.Object, e As System.EventArgs) Handles OkayButton1.Click
 
-        Dim iii As Integer
-        Dim jja As String = ""
-        Dim kkA As String = ""
+        Dim matches As Integer
+        Dim xChar As String = ""
+        Dim xCode As String = ""
         ' Each character is looked up on its own, and only an exact match in the second column of
         ' ListView1A counts.
         For y As Integer = 1 To Len(InBoxR1.Text)
-            jja = Mid(InBoxR1.Text, y, 1)
+            xChar = Mid(InBoxR1.Text, y, 1)
             ' The table lists the space character as "(space)", so the literal space is renamed to
             ' match it; the renamed text is also what "for" shows.
-            If jja = " " Then jja = "(space)"
-            iii = 0
-            ' Every row is scanned. kkA keeps the code of the last matching row and iii counts the
-            ' matches.
+            If xChar = " " Then xChar = "(space)"
+            matches = 0
+            ' Every row is scanned. xCode keeps the code of the last matching row and matches counts
+            ' the matches.
             For n As Integer = 0 To ListView1A.Items.Count - 1
-                If ListView1A.Items(n).SubItems(1).Text = jja Then
-                    kkA = ListView1A.Items(n).SubItems(0).Text
-                    iii += 1
+                If ListView1A.Items(n).SubItems(1).Text = xChar Then
+                    xCode = ListView1A.Items(n).SubItems(0).Text
+                    matches += 1
                 End If
             Next
             ' With no match, Form1 shows a message. With two or more matches the character adds
             ' nothing and no message is shown.
-            If iii = 0 Then
+            If matches = 0 Then
                 Form1.Label0.Text = "No match is found."
                 Form1.Label0.Visible = True
                 Form1.SearchTimer1.Enabled = True
 
-            ElseIf iii = 1 Then
+            ElseIf matches = 1 Then
                 ' The wrapper is applied whenever WrapperBox1 has text, whether CheckBox1 is
                 ' checked or not. For example, "Chr" and code 65 for "A" give "Chr(65) for A".
                 If WrapperBox1.Text = "" Then
                 Else
-                    kkA = WrapperBox1.Text & "(" & kkA & ")"
+                    xCode = WrapperBox1.Text & "(" & xCode & ")"
                 End If
                 ' The first entry goes in without a leading newline; later entries start on a new
                 ' line.
                 If Form1.OutBoxR1.Text = "" Then
                     If CheckBox1.Checked Then
-                        Form1.OutBoxR1.Text = kkA & " for " & jja
+                        Form1.OutBoxR1.Text = xCode & " for " & xChar
                     Else
-                        Form1.OutBoxR1.Text = kkA
+                        Form1.OutBoxR1.Text = xCode
                     End If
                 Else
                     If CheckBox1.Checked Then
-                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkA & " for " & jja
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xCode & " for " & xChar
                     Else
-                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkA
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xCode
                     End If
                 End If
             End If

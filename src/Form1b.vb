@@ -169,40 +169,40 @@ Partial Public Class Form1b
 
     Private Sub OkayButton1_Click(sender As System.Object, e As System.EventArgs) Handles OkayButton1.Click
 
-        Dim iii As Integer
-        Dim jjb As String = ""
-        Dim kkB As String = ""
+        Dim matches As Integer
+        Dim xValue As String = ""
+        Dim xChar As String = ""
         ' Each comma-separated value is looked up on its own, spaces ignored, and only an exact
         ' match in the first column of ListView1B counts.
         Dim xValues() As String = Split(Replace(InBoxR1.Text, " ", ""), ",")
         For y As Integer = 0 To xValues.Length - 1
-            jjb = xValues(y)
-            iii = 0
+            xValue = xValues(y)
+            matches = 0
             For n As Integer = 0 To ListView1B.Items.Count - 1
-                If ListView1B.Items(n).SubItems(0).Text = jjb Then
-                    kkB = ListView1B.Items(n).SubItems(1).Text
-                    iii += 1
+                If ListView1B.Items(n).SubItems(0).Text = xValue Then
+                    xChar = ListView1B.Items(n).SubItems(1).Text
+                    matches += 1
                 End If
             Next
-            If iii = 0 Then
+            If matches = 0 Then
                 Form1.Label0.Text = "No match is found."
                 Form1.Label0.Visible = True
                 Form1.SearchTimer1.Enabled = True
 
-            ElseIf iii = 1 Then
+            ElseIf matches = 1 Then
                 ' The wrapper goes round the value: "Chr" and 65 give "A for Chr(65)".
-                If WrapperBox1.Text <> "" Then jjb = WrapperBox1.Text & "(" & jjb & ")"
+                If WrapperBox1.Text <> "" Then xValue = WrapperBox1.Text & "(" & xValue & ")"
                 If Form1.OutBoxR1.Text = "" Then
                     If CheckBox1.Checked Then
-                        Form1.OutBoxR1.Text = kkB & " for " & jjb
+                        Form1.OutBoxR1.Text = xChar & " for " & xValue
                     Else
-                        Form1.OutBoxR1.Text = kkB
+                        Form1.OutBoxR1.Text = xChar
                     End If
                 Else
                     If CheckBox1.Checked Then
-                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkB & " for " & jjb
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xChar & " for " & xValue
                     Else
-                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & kkB
+                        Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xChar
                     End If
                 End If
             End If

@@ -227,9 +227,9 @@ Public Class Form1d
     Private Sub Form1d_KeyDown2(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Exit Sub
         Dim temp As Integer
-        Dim y As Integer = 0
-        Dim d As String = ""
-        Dim e1 As String = ""
+        Dim matches As Integer = 0
+        Dim xCode As String = ""
+        Dim xName As String = ""
 
 
         ' Every branch maps KeyCode to its own numeric Keys value, so temp ends up as the integer
@@ -898,13 +898,14 @@ Public Class Form1d
         Dim i As Integer = 0
         Dim o As Integer
         ' The comparison is an exact string match against temp.ToString, so a row text of "065"
-        ' would not match key 65. If several rows match, e1 keeps the text of the last one. y only
-        ' matters as zero versus nonzero. An empty list skips the loop and reports no match.
+        ' would not match key 65. If several rows match, xName keeps the text of the last one.
+        ' matches only matters as zero versus nonzero. An empty list skips the loop and reports no
+        ' match.
         For o = i To ListView1D.Items.Count - 1
             If ListView1D.Items(o).SubItems(0).Text = temp.ToString Then
-                d = temp.ToString
-                e1 = ListView1D.Items(o).SubItems(1).Text
-                y = y + 1
+                xCode = temp.ToString
+                xName = ListView1D.Items(o).SubItems(1).Text
+                matches = matches + 1
 
 
             End If
@@ -912,7 +913,7 @@ Public Class Form1d
 
         ' Any key without a matching row, including one that fell through to 0 with no "0" row,
         ' shows this message on the main window instead of appending output.
-        If y = 0 Then
+        If matches = 0 Then
             Form1.Label0.Text = "No match is found."
             Form1.Label0.Visible = True
             Form1.SearchTimer1.Enabled = True
@@ -928,7 +929,7 @@ Public Class Form1d
             ' unchecked and the box is hidden. Hiding the box does not clear it. With "Chr" in the
             ' box, key A gives "Chr(65)".
             If WrapperBox1.Text <> "" Then
-                d = WrapperBox1.Text & "(" & d & ")"
+                xCode = WrapperBox1.Text & "(" & xCode & ")"
             End If
 
 
@@ -939,15 +940,15 @@ Public Class Form1d
                 ' with a blank line. Each later entry goes on its own line after vbNewLine, which
                 ' is CR+LF.
                 If Form1.OutBoxR1.Text = "" Then
-                    Form1.OutBoxR1.Text = d + " for " & e1
+                    Form1.OutBoxR1.Text = xCode + " for " & xName
                 Else
-                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & d & " for " & e1
+                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xCode & " for " & xName
                 End If
             Else
                 If Form1.OutBoxR1.Text = "" Then
-                    Form1.OutBoxR1.Text = d
+                    Form1.OutBoxR1.Text = xCode
                 Else
-                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & d
+                    Form1.OutBoxR1.Text = Form1.OutBoxR1.Text & vbNewLine & xCode
                 End If
             End If
         End If

@@ -14,530 +14,530 @@ Partial Public Class Form1g
     ''' </summary>
     Public Sub xTechSymbols2()
 
-        Dim ITEM0GItem0 As New ListViewItem("⎀")
-        ListViewG1.Items.Add(ITEM0GItem0)
-        ITEM0GItem0.SubItems.Add("2380")
-        ITEM0GItem0.SubItems.Add("INSERTION SYMBOL")
-
-        Dim ITEM0GItem1 As New ListViewItem("⎁")
-        ListViewG1.Items.Add(ITEM0GItem1)
-        ITEM0GItem1.SubItems.Add("2381")
-        ITEM0GItem1.SubItems.Add("CONTINUOUS UNDERLINE SYMBOL")
-
-        Dim ITEM0GItem2 As New ListViewItem("⎂")
-        ListViewG1.Items.Add(ITEM0GItem2)
-        ITEM0GItem2.SubItems.Add("2382")
-        ITEM0GItem2.SubItems.Add("DISCONTINUOUS UNDERLINE SYMBOL")
-
-        Dim ITEM0GItem3 As New ListViewItem("⎃")
-        ListViewG1.Items.Add(ITEM0GItem3)
-        ITEM0GItem3.SubItems.Add("2383")
-        ITEM0GItem3.SubItems.Add("EMPHASIS SYMBOL")
-
-        Dim ITEM0GItem4 As New ListViewItem("⎄")
-        ListViewG1.Items.Add(ITEM0GItem4)
-        ITEM0GItem4.SubItems.Add("2384")
-        ITEM0GItem4.SubItems.Add("COMPOSITION SYMBOL")
-
-        Dim ITEM0GItem5 As New ListViewItem("⎅")
-        ListViewG1.Items.Add(ITEM0GItem5)
-        ITEM0GItem5.SubItems.Add("2385")
-        ITEM0GItem5.SubItems.Add("WHITE SQUARE WITH CENTRE VERTICAL LINE")
-
-        Dim ITEM0GItem6 As New ListViewItem("⎆")
-        ListViewG1.Items.Add(ITEM0GItem6)
-        ITEM0GItem6.SubItems.Add("2386")
-        ITEM0GItem6.SubItems.Add("ENTER SYMBOL")
-
-        Dim ITEM0GItem7 As New ListViewItem("⎇")
-        ListViewG1.Items.Add(ITEM0GItem7)
-        ITEM0GItem7.SubItems.Add("2387")
-        ITEM0GItem7.SubItems.Add("ALTERNATIVE KEY SYMBOL")
-
-        Dim ITEM0GItem8 As New ListViewItem("⎈")
-        ListViewG1.Items.Add(ITEM0GItem8)
-        ITEM0GItem8.SubItems.Add("2388")
-        ITEM0GItem8.SubItems.Add("HELM SYMBOL")
-
-        Dim ITEM0GItem9 As New ListViewItem("⎉")
-        ListViewG1.Items.Add(ITEM0GItem9)
-        ITEM0GItem9.SubItems.Add("2389")
-        ITEM0GItem9.SubItems.Add("CIRCLED HORIZONTAL BAR WITH NOTCH")
-
-        Dim ITEM0GItem10 As New ListViewItem("⎊")
-        ListViewG1.Items.Add(ITEM0GItem10)
-        ITEM0GItem10.SubItems.Add("238A")
-        ITEM0GItem10.SubItems.Add("CIRCLED TRIANGLE DOWN")
-
-        Dim ITEM0GItem11 As New ListViewItem("⎋")
-        ListViewG1.Items.Add(ITEM0GItem11)
-        ITEM0GItem11.SubItems.Add("238B")
-        ITEM0GItem11.SubItems.Add("BROKEN CIRCLE WITH NORTHWEST ARROW")
-
-        Dim ITEM0GItem12 As New ListViewItem("⎌")
-        ListViewG1.Items.Add(ITEM0GItem12)
-        ITEM0GItem12.SubItems.Add("238C")
-        ITEM0GItem12.SubItems.Add("UNDO SYMBOL")
-
-        Dim ITEM0GItem13 As New ListViewItem("⎍")
-        ListViewG1.Items.Add(ITEM0GItem13)
-        ITEM0GItem13.SubItems.Add("238D")
-        ITEM0GItem13.SubItems.Add("MONOSTABLE SYMBOL")
-
-        Dim ITEM0GItem14 As New ListViewItem("⎎")
-        ListViewG1.Items.Add(ITEM0GItem14)
-        ITEM0GItem14.SubItems.Add("238E")
-        ITEM0GItem14.SubItems.Add("HYSTERESIS SYMBOL")
-
-        Dim ITEM0GItem15 As New ListViewItem("⎏")
-        ListViewG1.Items.Add(ITEM0GItem15)
-        ITEM0GItem15.SubItems.Add("238F")
-        ITEM0GItem15.SubItems.Add("OPEN-CIRCUIT-OUTPUT H-TYPE SYMBOL")
-
-        Dim ITEM0GItem16 As New ListViewItem("⎐")
-        ListViewG1.Items.Add(ITEM0GItem16)
-        ITEM0GItem16.SubItems.Add("2390")
-        ITEM0GItem16.SubItems.Add("OPEN-CIRCUIT-OUTPUT L-TYPE SYMBOL")
-
-        Dim ITEM0GItem17 As New ListViewItem("⎑")
-        ListViewG1.Items.Add(ITEM0GItem17)
-        ITEM0GItem17.SubItems.Add("2391")
-        ITEM0GItem17.SubItems.Add("PASSIVE-PULL-DOWN-OUTPUT SYMBOL")
-
-        Dim ITEM0GItem18 As New ListViewItem("⎒")
-        ListViewG1.Items.Add(ITEM0GItem18)
-        ITEM0GItem18.SubItems.Add("2392")
-        ITEM0GItem18.SubItems.Add("PASSIVE-PULL-UP-OUTPUT SYMBOL")
-
-        Dim ITEM0GItem19 As New ListViewItem("⎓")
-        ListViewG1.Items.Add(ITEM0GItem19)
-        ITEM0GItem19.SubItems.Add("2393")
-        ITEM0GItem19.SubItems.Add("DIRECT CURRENT SYMBOL FORM TWO")
-
-        Dim ITEM0GItem20 As New ListViewItem("⎔")
-        ListViewG1.Items.Add(ITEM0GItem20)
-        ITEM0GItem20.SubItems.Add("2394")
-        ITEM0GItem20.SubItems.Add("SOFTWARE-FUNCTION SYMBOL")
-
-        Dim ITEM0GItem21 As New ListViewItem("⎕")
-        ListViewG1.Items.Add(ITEM0GItem21)
-        ITEM0GItem21.SubItems.Add("2395")
-        ITEM0GItem21.SubItems.Add("APL FUNCTIONAL SYMBOL QUAD")
-
-        Dim ITEM0GItem22 As New ListViewItem("⎖")
-        ListViewG1.Items.Add(ITEM0GItem22)
-        ITEM0GItem22.SubItems.Add("2396")
-        ITEM0GItem22.SubItems.Add("DECIMAL SEPARATOR KEY SYMBOL")
-
-        Dim ITEM0GItem23 As New ListViewItem("⎗")
-        ListViewG1.Items.Add(ITEM0GItem23)
-        ITEM0GItem23.SubItems.Add("2397")
-        ITEM0GItem23.SubItems.Add("PREVIOUS PAGE")
-
-        Dim ITEM0GItem24 As New ListViewItem("⎘")
-        ListViewG1.Items.Add(ITEM0GItem24)
-        ITEM0GItem24.SubItems.Add("2398")
-        ITEM0GItem24.SubItems.Add("NEXT PAGE")
-
-        Dim ITEM0GItem25 As New ListViewItem("⎙")
-        ListViewG1.Items.Add(ITEM0GItem25)
-        ITEM0GItem25.SubItems.Add("2399")
-        ITEM0GItem25.SubItems.Add("PRINT SCREEN SYMBOL")
-
-        Dim ITEM0GItem26 As New ListViewItem("⎚")
-        ListViewG1.Items.Add(ITEM0GItem26)
-        ITEM0GItem26.SubItems.Add("239A")
-        ITEM0GItem26.SubItems.Add("CLEAR SCREEN SYMBOL")
-
-        Dim ITEM0GItem27 As New ListViewItem("⎛")
-        ListViewG1.Items.Add(ITEM0GItem27)
-        ITEM0GItem27.SubItems.Add("239B")
-        ITEM0GItem27.SubItems.Add("LEFT PARENTHESIS UPPER HOOK")
-
-        Dim ITEM0GItem28 As New ListViewItem("⎜")
-        ListViewG1.Items.Add(ITEM0GItem28)
-        ITEM0GItem28.SubItems.Add("239C")
-        ITEM0GItem28.SubItems.Add("LEFT PARENTHESIS EXTENSION")
-
-        Dim ITEM0GItem29 As New ListViewItem("⎝")
-        ListViewG1.Items.Add(ITEM0GItem29)
-        ITEM0GItem29.SubItems.Add("239D")
-        ITEM0GItem29.SubItems.Add("LEFT PARENTHESIS LOWER HOOK")
-
-        Dim ITEM0GItem30 As New ListViewItem("⎞")
-        ListViewG1.Items.Add(ITEM0GItem30)
-        ITEM0GItem30.SubItems.Add("239E")
-        ITEM0GItem30.SubItems.Add("RIGHT PARENTHESIS UPPER HOOK")
-
-        Dim ITEM0GItem31 As New ListViewItem("⎟")
-        ListViewG1.Items.Add(ITEM0GItem31)
-        ITEM0GItem31.SubItems.Add("239F")
-        ITEM0GItem31.SubItems.Add("RIGHT PARENTHESIS EXTENSION")
-
-        Dim ITEM0GItem32 As New ListViewItem("⎠")
-        ListViewG1.Items.Add(ITEM0GItem32)
-        ITEM0GItem32.SubItems.Add("23A0")
-        ITEM0GItem32.SubItems.Add("RIGHT PARENTHESIS LOWER HOOK")
-
-        Dim ITEM0GItem33 As New ListViewItem("⎡")
-        ListViewG1.Items.Add(ITEM0GItem33)
-        ITEM0GItem33.SubItems.Add("23A1")
-        ITEM0GItem33.SubItems.Add("LEFT SQUARE BRACKET UPPER CORNER")
-
-        Dim ITEM0GItem34 As New ListViewItem("⎢")
-        ListViewG1.Items.Add(ITEM0GItem34)
-        ITEM0GItem34.SubItems.Add("23A2")
-        ITEM0GItem34.SubItems.Add("LEFT SQUARE BRACKET EXTENSION")
-
-        Dim ITEM0GItem35 As New ListViewItem("⎣")
-        ListViewG1.Items.Add(ITEM0GItem35)
-        ITEM0GItem35.SubItems.Add("23A3")
-        ITEM0GItem35.SubItems.Add("LEFT SQUARE BRACKET LOWER CORNER")
-
-        Dim ITEM0GItem36 As New ListViewItem("⎤")
-        ListViewG1.Items.Add(ITEM0GItem36)
-        ITEM0GItem36.SubItems.Add("23A4")
-        ITEM0GItem36.SubItems.Add("RIGHT SQUARE BRACKET UPPER CORNER")
-
-        Dim ITEM0GItem37 As New ListViewItem("⎥")
-        ListViewG1.Items.Add(ITEM0GItem37)
-        ITEM0GItem37.SubItems.Add("23A5")
-        ITEM0GItem37.SubItems.Add("RIGHT SQUARE BRACKET EXTENSION")
-
-        Dim ITEM0GItem38 As New ListViewItem("⎦")
-        ListViewG1.Items.Add(ITEM0GItem38)
-        ITEM0GItem38.SubItems.Add("23A6")
-        ITEM0GItem38.SubItems.Add("RIGHT SQUARE BRACKET LOWER CORNER")
-
-        Dim ITEM0GItem39 As New ListViewItem("⎧")
-        ListViewG1.Items.Add(ITEM0GItem39)
-        ITEM0GItem39.SubItems.Add("23A7")
-        ITEM0GItem39.SubItems.Add("LEFT CURLY BRACKET UPPER HOOK")
-
-        Dim ITEM0GItem40 As New ListViewItem("⎨")
-        ListViewG1.Items.Add(ITEM0GItem40)
-        ITEM0GItem40.SubItems.Add("23A8")
-        ITEM0GItem40.SubItems.Add("LEFT CURLY BRACKET MIDDLE PIECE")
-
-        Dim ITEM0GItem41 As New ListViewItem("⎩")
-        ListViewG1.Items.Add(ITEM0GItem41)
-        ITEM0GItem41.SubItems.Add("23A9")
-        ITEM0GItem41.SubItems.Add("LEFT CURLY BRACKET LOWER HOOK")
-
-        Dim ITEM0GItem42 As New ListViewItem("⎪")
-        ListViewG1.Items.Add(ITEM0GItem42)
-        ITEM0GItem42.SubItems.Add("23AA")
-        ITEM0GItem42.SubItems.Add("CURLY BRACKET EXTENSION")
-
-        Dim ITEM0GItem43 As New ListViewItem("⎫")
-        ListViewG1.Items.Add(ITEM0GItem43)
-        ITEM0GItem43.SubItems.Add("23AB")
-        ITEM0GItem43.SubItems.Add("RIGHT CURLY BRACKET UPPER HOOK")
-
-        Dim ITEM0GItem44 As New ListViewItem("⎬")
-        ListViewG1.Items.Add(ITEM0GItem44)
-        ITEM0GItem44.SubItems.Add("23AC")
-        ITEM0GItem44.SubItems.Add("RIGHT CURLY BRACKET MIDDLE PIECE")
-
-        Dim ITEM0GItem45 As New ListViewItem("⎭")
-        ListViewG1.Items.Add(ITEM0GItem45)
-        ITEM0GItem45.SubItems.Add("23AD")
-        ITEM0GItem45.SubItems.Add("RIGHT CURLY BRACKET LOWER HOOK")
-
-        Dim ITEM0GItem46 As New ListViewItem("⎮")
-        ListViewG1.Items.Add(ITEM0GItem46)
-        ITEM0GItem46.SubItems.Add("23AE")
-        ITEM0GItem46.SubItems.Add("INTEGRAL EXTENSION")
-
-        Dim ITEM0GItem47 As New ListViewItem("⎯")
-        ListViewG1.Items.Add(ITEM0GItem47)
-        ITEM0GItem47.SubItems.Add("23AF")
-        ITEM0GItem47.SubItems.Add("HORIZONTAL LINE EXTENSION")
-
-        Dim ITEM0GItem48 As New ListViewItem("⎰")
-        ListViewG1.Items.Add(ITEM0GItem48)
-        ITEM0GItem48.SubItems.Add("23B0")
-        ITEM0GItem48.SubItems.Add("UPPER LEFT OR LOWER RIGHT CURLY BRACKET SECTION")
-
-        Dim ITEM0GItem49 As New ListViewItem("⎱")
-        ListViewG1.Items.Add(ITEM0GItem49)
-        ITEM0GItem49.SubItems.Add("23B1")
-        ITEM0GItem49.SubItems.Add("UPPER RIGHT OR LOWER LEFT CURLY BRACKET SECTION")
-
-        Dim ITEM0GItem50 As New ListViewItem("⎲")
-        ListViewG1.Items.Add(ITEM0GItem50)
-        ITEM0GItem50.SubItems.Add("23B2")
-        ITEM0GItem50.SubItems.Add("SUMMATION TOP")
-
-        Dim ITEM0GItem51 As New ListViewItem("⎳")
-        ListViewG1.Items.Add(ITEM0GItem51)
-        ITEM0GItem51.SubItems.Add("23B3")
-        ITEM0GItem51.SubItems.Add("SUMMATION BOTTOM")
-
-        Dim ITEM0GItem52 As New ListViewItem("⎴")
-        ListViewG1.Items.Add(ITEM0GItem52)
-        ITEM0GItem52.SubItems.Add("23B4")
-        ITEM0GItem52.SubItems.Add("TOP SQUARE BRACKET")
-
-        Dim ITEM0GItem53 As New ListViewItem("⎵")
-        ListViewG1.Items.Add(ITEM0GItem53)
-        ITEM0GItem53.SubItems.Add("23B5")
-        ITEM0GItem53.SubItems.Add("BOTTOM SQUARE BRACKET")
-
-        Dim ITEM0GItem54 As New ListViewItem("⎶")
-        ListViewG1.Items.Add(ITEM0GItem54)
-        ITEM0GItem54.SubItems.Add("23B6")
-        ITEM0GItem54.SubItems.Add("BOTTOM SQUARE BRACKET OVER TOP SQUARE BRACKET")
-
-        Dim ITEM0GItem55 As New ListViewItem("⎷")
-        ListViewG1.Items.Add(ITEM0GItem55)
-        ITEM0GItem55.SubItems.Add("23B7")
-        ITEM0GItem55.SubItems.Add("RADICAL SYMBOL BOTTOM")
-
-        Dim ITEM0GItem56 As New ListViewItem("⎸")
-        ListViewG1.Items.Add(ITEM0GItem56)
-        ITEM0GItem56.SubItems.Add("23B8")
-        ITEM0GItem56.SubItems.Add("LEFT VERTICAL BOX LINE")
-
-        Dim ITEM0GItem57 As New ListViewItem("⎹")
-        ListViewG1.Items.Add(ITEM0GItem57)
-        ITEM0GItem57.SubItems.Add("23B9")
-        ITEM0GItem57.SubItems.Add("RIGHT VERTICAL BOX LINE")
-
-        Dim ITEM0GItem58 As New ListViewItem("⎺")
-        ListViewG1.Items.Add(ITEM0GItem58)
-        ITEM0GItem58.SubItems.Add("23BA")
-        ITEM0GItem58.SubItems.Add("HORIZONTAL SCAN LINE-1")
-
-        Dim ITEM0GItem59 As New ListViewItem("⎻")
-        ListViewG1.Items.Add(ITEM0GItem59)
-        ITEM0GItem59.SubItems.Add("23BB")
-        ITEM0GItem59.SubItems.Add("HORIZONTAL SCAN LINE-3")
-
-        Dim ITEM0GItem60 As New ListViewItem("⎼")
-        ListViewG1.Items.Add(ITEM0GItem60)
-        ITEM0GItem60.SubItems.Add("23BC")
-        ITEM0GItem60.SubItems.Add("HORIZONTAL SCAN LINE-7")
-
-        Dim ITEM0GItem61 As New ListViewItem("⎽")
-        ListViewG1.Items.Add(ITEM0GItem61)
-        ITEM0GItem61.SubItems.Add("23BD")
-        ITEM0GItem61.SubItems.Add("HORIZONTAL SCAN LINE-9")
-
-        Dim ITEM0GItem62 As New ListViewItem("⎾")
-        ListViewG1.Items.Add(ITEM0GItem62)
-        ITEM0GItem62.SubItems.Add("23BE")
-        ITEM0GItem62.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND TOP RIGHT")
-
-        Dim ITEM0GItem63 As New ListViewItem("⎿")
-        ListViewG1.Items.Add(ITEM0GItem63)
-        ITEM0GItem63.SubItems.Add("23BF")
-        ITEM0GItem63.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND BOTTOM RIGHT")
-
-        Dim ITEM0GItem64 As New ListViewItem("⏀")
-        ListViewG1.Items.Add(ITEM0GItem64)
-        ITEM0GItem64.SubItems.Add("23C0")
-        ITEM0GItem64.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL WITH CIRCLE")
-
-        Dim ITEM0GItem65 As New ListViewItem("⏁")
-        ListViewG1.Items.Add(ITEM0GItem65)
-        ITEM0GItem65.SubItems.Add("23C1")
-        ITEM0GItem65.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH CIRCLE")
-
-        Dim ITEM0GItem66 As New ListViewItem("⏂")
-        ListViewG1.Items.Add(ITEM0GItem66)
-        ITEM0GItem66.SubItems.Add("23C2")
-        ITEM0GItem66.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH CIRCLE")
-
-        Dim ITEM0GItem67 As New ListViewItem("⏃")
-        ListViewG1.Items.Add(ITEM0GItem67)
-        ITEM0GItem67.SubItems.Add("23C3")
-        ITEM0GItem67.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL WITH TRIANGLE")
-
-        Dim ITEM0GItem68 As New ListViewItem("⏄")
-        ListViewG1.Items.Add(ITEM0GItem68)
-        ITEM0GItem68.SubItems.Add("23C4")
-        ITEM0GItem68.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH TRIANGLE")
-
-        Dim ITEM0GItem69 As New ListViewItem("⏅")
-        ListViewG1.Items.Add(ITEM0GItem69)
-        ITEM0GItem69.SubItems.Add("23C5")
-        ITEM0GItem69.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH TRIANGLE")
-
-        Dim ITEM0GItem70 As New ListViewItem("⏆")
-        ListViewG1.Items.Add(ITEM0GItem70)
-        ITEM0GItem70.SubItems.Add("23C6")
-        ITEM0GItem70.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND WAVE")
-
-        Dim ITEM0GItem71 As New ListViewItem("⏇")
-        ListViewG1.Items.Add(ITEM0GItem71)
-        ITEM0GItem71.SubItems.Add("23C7")
-        ITEM0GItem71.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH WAVE")
-
-        Dim ITEM0GItem72 As New ListViewItem("⏈")
-        ListViewG1.Items.Add(ITEM0GItem72)
-        ITEM0GItem72.SubItems.Add("23C8")
-        ITEM0GItem72.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH WAVE")
-
-        Dim ITEM0GItem73 As New ListViewItem("⏉")
-        ListViewG1.Items.Add(ITEM0GItem73)
-        ITEM0GItem73.SubItems.Add("23C9")
-        ITEM0GItem73.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL")
-
-        Dim ITEM0GItem74 As New ListViewItem("⏊")
-        ListViewG1.Items.Add(ITEM0GItem74)
-        ITEM0GItem74.SubItems.Add("23CA")
-        ITEM0GItem74.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL")
-
-        Dim ITEM0GItem75 As New ListViewItem("⏋")
-        ListViewG1.Items.Add(ITEM0GItem75)
-        ITEM0GItem75.SubItems.Add("23CB")
-        ITEM0GItem75.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND TOP LEFT")
-
-        Dim ITEM0GItem76 As New ListViewItem("⏌")
-        ListViewG1.Items.Add(ITEM0GItem76)
-        ITEM0GItem76.SubItems.Add("23CC")
-        ITEM0GItem76.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND BOTTOM LEFT")
-
-        Dim ITEM0GItem77 As New ListViewItem("⏍")
-        ListViewG1.Items.Add(ITEM0GItem77)
-        ITEM0GItem77.SubItems.Add("23CD")
-        ITEM0GItem77.SubItems.Add("SQUARE FOOT")
-
-        Dim ITEM0GItem78 As New ListViewItem("⏎")
-        ListViewG1.Items.Add(ITEM0GItem78)
-        ITEM0GItem78.SubItems.Add("23CE")
-        ITEM0GItem78.SubItems.Add("RETURN SYMBOL")
-
-        Dim ITEM0GItem79 As New ListViewItem("⏏")
-        ListViewG1.Items.Add(ITEM0GItem79)
-        ITEM0GItem79.SubItems.Add("23CF")
-        ITEM0GItem79.SubItems.Add("EJECT SYMBOL")
-
-        Dim ITEM0GItem80 As New ListViewItem("⏐")
-        ListViewG1.Items.Add(ITEM0GItem80)
-        ITEM0GItem80.SubItems.Add("23D0")
-        ITEM0GItem80.SubItems.Add("VERTICAL LINE EXTENSION")
-
-        Dim ITEM0GItem81 As New ListViewItem("⏑")
-        ListViewG1.Items.Add(ITEM0GItem81)
-        ITEM0GItem81.SubItems.Add("23D1")
-        ITEM0GItem81.SubItems.Add("METRICAL BREVE")
-
-        Dim ITEM0GItem82 As New ListViewItem("⏒")
-        ListViewG1.Items.Add(ITEM0GItem82)
-        ITEM0GItem82.SubItems.Add("23D2")
-        ITEM0GItem82.SubItems.Add("METRICAL LONG OVER SHORT")
-
-        Dim ITEM0GItem83 As New ListViewItem("⏓")
-        ListViewG1.Items.Add(ITEM0GItem83)
-        ITEM0GItem83.SubItems.Add("23D3")
-        ITEM0GItem83.SubItems.Add("METRICAL SHORT OVER LONG")
-
-        Dim ITEM0GItem84 As New ListViewItem("⏔")
-        ListViewG1.Items.Add(ITEM0GItem84)
-        ITEM0GItem84.SubItems.Add("23D4")
-        ITEM0GItem84.SubItems.Add("METRICAL LONG OVER TWO SHORTS")
-
-        Dim ITEM0GItem85 As New ListViewItem("⏕")
-        ListViewG1.Items.Add(ITEM0GItem85)
-        ITEM0GItem85.SubItems.Add("23D5")
-        ITEM0GItem85.SubItems.Add("METRICAL TWO SHORTS OVER LONG")
-
-        Dim ITEM0GItem86 As New ListViewItem("⏖")
-        ListViewG1.Items.Add(ITEM0GItem86)
-        ITEM0GItem86.SubItems.Add("23D6")
-        ITEM0GItem86.SubItems.Add("METRICAL TWO SHORTS JOINED")
-
-        Dim ITEM0GItem87 As New ListViewItem("⏗")
-        ListViewG1.Items.Add(ITEM0GItem87)
-        ITEM0GItem87.SubItems.Add("23D7")
-        ITEM0GItem87.SubItems.Add("METRICAL TRISEME")
-
-        Dim ITEM0GItem88 As New ListViewItem("⏘")
-        ListViewG1.Items.Add(ITEM0GItem88)
-        ITEM0GItem88.SubItems.Add("23D8")
-        ITEM0GItem88.SubItems.Add("METRICAL TETRASEME")
-
-        Dim ITEM0GItem89 As New ListViewItem("⏙")
-        ListViewG1.Items.Add(ITEM0GItem89)
-        ITEM0GItem89.SubItems.Add("23D9")
-        ITEM0GItem89.SubItems.Add("METRICAL PENTASEME")
-
-        Dim ITEM0GItem90 As New ListViewItem("⏚")
-        ListViewG1.Items.Add(ITEM0GItem90)
-        ITEM0GItem90.SubItems.Add("23DA")
-        ITEM0GItem90.SubItems.Add("EARTH GROUND")
-
-        Dim ITEM0GItem91 As New ListViewItem("⏛")
-        ListViewG1.Items.Add(ITEM0GItem91)
-        ITEM0GItem91.SubItems.Add("23DB")
-        ITEM0GItem91.SubItems.Add("FUSE")
-
-        Dim ITEM0GItem92 As New ListViewItem("⏜")
-        ListViewG1.Items.Add(ITEM0GItem92)
-        ITEM0GItem92.SubItems.Add("23DC")
-        ITEM0GItem92.SubItems.Add("TOP PARENTHESIS")
-
-        Dim ITEM0GItem93 As New ListViewItem("⏝")
-        ListViewG1.Items.Add(ITEM0GItem93)
-        ITEM0GItem93.SubItems.Add("23DD")
-        ITEM0GItem93.SubItems.Add("BOTTOM PARENTHESIS")
-
-        Dim ITEM0GItem94 As New ListViewItem("⏞")
-        ListViewG1.Items.Add(ITEM0GItem94)
-        ITEM0GItem94.SubItems.Add("23DE")
-        ITEM0GItem94.SubItems.Add("TOP CURLY BRACKET")
-
-        Dim ITEM0GItem95 As New ListViewItem("⏟")
-        ListViewG1.Items.Add(ITEM0GItem95)
-        ITEM0GItem95.SubItems.Add("23DF")
-        ITEM0GItem95.SubItems.Add("BOTTOM CURLY BRACKET")
-
-        Dim ITEM0GItem96 As New ListViewItem("⏠")
-        ListViewG1.Items.Add(ITEM0GItem96)
-        ITEM0GItem96.SubItems.Add("23E0")
-        ITEM0GItem96.SubItems.Add("TOP TORTOISE SHELL BRACKET")
-
-        Dim ITEM0GItem97 As New ListViewItem("⏡")
-        ListViewG1.Items.Add(ITEM0GItem97)
-        ITEM0GItem97.SubItems.Add("23E1")
-        ITEM0GItem97.SubItems.Add("BOTTOM TORTOISE SHELL BRACKET")
-
-        Dim ITEM0GItem98 As New ListViewItem("⏢")
-        ListViewG1.Items.Add(ITEM0GItem98)
-        ITEM0GItem98.SubItems.Add("23E2")
-        ITEM0GItem98.SubItems.Add("WHITE TRAPEZIUM")
-
-        Dim ITEM0GItem99 As New ListViewItem("⏣")
-        ListViewG1.Items.Add(ITEM0GItem99)
-        ITEM0GItem99.SubItems.Add("23E3")
-        ITEM0GItem99.SubItems.Add("BENZENE RING WITH CIRCLE")
-
-        Dim ITEM0GItem100 As New ListViewItem("⏤")
-        ListViewG1.Items.Add(ITEM0GItem100)
-        ITEM0GItem100.SubItems.Add("23E4")
-        ITEM0GItem100.SubItems.Add("STRAIGHTNESS")
-
-        Dim ITEM0GItem101 As New ListViewItem("⏥")
-        ListViewG1.Items.Add(ITEM0GItem101)
-        ITEM0GItem101.SubItems.Add("23E5")
-        ITEM0GItem101.SubItems.Add("FLATNESS")
-
-        Dim ITEM0GItem102 As New ListViewItem("⏦")
-        ListViewG1.Items.Add(ITEM0GItem102)
-        ITEM0GItem102.SubItems.Add("23E6")
-        ITEM0GItem102.SubItems.Add("AC CURRENT")
-
-        Dim ITEM0GItem103 As New ListViewItem("⏧")
-        ListViewG1.Items.Add(ITEM0GItem103)
-        ITEM0GItem103.SubItems.Add("23E7")
-        ITEM0GItem103.SubItems.Add("ELECTRICAL INTERSECTION")
-
-        Dim ITEM0GItem104 As New ListViewItem("⏨")
-        ListViewG1.Items.Add(ITEM0GItem104)
-        ITEM0GItem104.SubItems.Add("23E8")
-        ITEM0GItem104.SubItems.Add("DECIMAL EXPONENT SYMBOL")
+        Dim techItem0 As New ListViewItem("⎀")
+        ListViewG1.Items.Add(techItem0)
+        techItem0.SubItems.Add("2380")
+        techItem0.SubItems.Add("INSERTION SYMBOL")
+
+        Dim techItem1 As New ListViewItem("⎁")
+        ListViewG1.Items.Add(techItem1)
+        techItem1.SubItems.Add("2381")
+        techItem1.SubItems.Add("CONTINUOUS UNDERLINE SYMBOL")
+
+        Dim techItem2 As New ListViewItem("⎂")
+        ListViewG1.Items.Add(techItem2)
+        techItem2.SubItems.Add("2382")
+        techItem2.SubItems.Add("DISCONTINUOUS UNDERLINE SYMBOL")
+
+        Dim techItem3 As New ListViewItem("⎃")
+        ListViewG1.Items.Add(techItem3)
+        techItem3.SubItems.Add("2383")
+        techItem3.SubItems.Add("EMPHASIS SYMBOL")
+
+        Dim techItem4 As New ListViewItem("⎄")
+        ListViewG1.Items.Add(techItem4)
+        techItem4.SubItems.Add("2384")
+        techItem4.SubItems.Add("COMPOSITION SYMBOL")
+
+        Dim techItem5 As New ListViewItem("⎅")
+        ListViewG1.Items.Add(techItem5)
+        techItem5.SubItems.Add("2385")
+        techItem5.SubItems.Add("WHITE SQUARE WITH CENTRE VERTICAL LINE")
+
+        Dim techItem6 As New ListViewItem("⎆")
+        ListViewG1.Items.Add(techItem6)
+        techItem6.SubItems.Add("2386")
+        techItem6.SubItems.Add("ENTER SYMBOL")
+
+        Dim techItem7 As New ListViewItem("⎇")
+        ListViewG1.Items.Add(techItem7)
+        techItem7.SubItems.Add("2387")
+        techItem7.SubItems.Add("ALTERNATIVE KEY SYMBOL")
+
+        Dim techItem8 As New ListViewItem("⎈")
+        ListViewG1.Items.Add(techItem8)
+        techItem8.SubItems.Add("2388")
+        techItem8.SubItems.Add("HELM SYMBOL")
+
+        Dim techItem9 As New ListViewItem("⎉")
+        ListViewG1.Items.Add(techItem9)
+        techItem9.SubItems.Add("2389")
+        techItem9.SubItems.Add("CIRCLED HORIZONTAL BAR WITH NOTCH")
+
+        Dim techItem10 As New ListViewItem("⎊")
+        ListViewG1.Items.Add(techItem10)
+        techItem10.SubItems.Add("238A")
+        techItem10.SubItems.Add("CIRCLED TRIANGLE DOWN")
+
+        Dim techItem11 As New ListViewItem("⎋")
+        ListViewG1.Items.Add(techItem11)
+        techItem11.SubItems.Add("238B")
+        techItem11.SubItems.Add("BROKEN CIRCLE WITH NORTHWEST ARROW")
+
+        Dim techItem12 As New ListViewItem("⎌")
+        ListViewG1.Items.Add(techItem12)
+        techItem12.SubItems.Add("238C")
+        techItem12.SubItems.Add("UNDO SYMBOL")
+
+        Dim techItem13 As New ListViewItem("⎍")
+        ListViewG1.Items.Add(techItem13)
+        techItem13.SubItems.Add("238D")
+        techItem13.SubItems.Add("MONOSTABLE SYMBOL")
+
+        Dim techItem14 As New ListViewItem("⎎")
+        ListViewG1.Items.Add(techItem14)
+        techItem14.SubItems.Add("238E")
+        techItem14.SubItems.Add("HYSTERESIS SYMBOL")
+
+        Dim techItem15 As New ListViewItem("⎏")
+        ListViewG1.Items.Add(techItem15)
+        techItem15.SubItems.Add("238F")
+        techItem15.SubItems.Add("OPEN-CIRCUIT-OUTPUT H-TYPE SYMBOL")
+
+        Dim techItem16 As New ListViewItem("⎐")
+        ListViewG1.Items.Add(techItem16)
+        techItem16.SubItems.Add("2390")
+        techItem16.SubItems.Add("OPEN-CIRCUIT-OUTPUT L-TYPE SYMBOL")
+
+        Dim techItem17 As New ListViewItem("⎑")
+        ListViewG1.Items.Add(techItem17)
+        techItem17.SubItems.Add("2391")
+        techItem17.SubItems.Add("PASSIVE-PULL-DOWN-OUTPUT SYMBOL")
+
+        Dim techItem18 As New ListViewItem("⎒")
+        ListViewG1.Items.Add(techItem18)
+        techItem18.SubItems.Add("2392")
+        techItem18.SubItems.Add("PASSIVE-PULL-UP-OUTPUT SYMBOL")
+
+        Dim techItem19 As New ListViewItem("⎓")
+        ListViewG1.Items.Add(techItem19)
+        techItem19.SubItems.Add("2393")
+        techItem19.SubItems.Add("DIRECT CURRENT SYMBOL FORM TWO")
+
+        Dim techItem20 As New ListViewItem("⎔")
+        ListViewG1.Items.Add(techItem20)
+        techItem20.SubItems.Add("2394")
+        techItem20.SubItems.Add("SOFTWARE-FUNCTION SYMBOL")
+
+        Dim techItem21 As New ListViewItem("⎕")
+        ListViewG1.Items.Add(techItem21)
+        techItem21.SubItems.Add("2395")
+        techItem21.SubItems.Add("APL FUNCTIONAL SYMBOL QUAD")
+
+        Dim techItem22 As New ListViewItem("⎖")
+        ListViewG1.Items.Add(techItem22)
+        techItem22.SubItems.Add("2396")
+        techItem22.SubItems.Add("DECIMAL SEPARATOR KEY SYMBOL")
+
+        Dim techItem23 As New ListViewItem("⎗")
+        ListViewG1.Items.Add(techItem23)
+        techItem23.SubItems.Add("2397")
+        techItem23.SubItems.Add("PREVIOUS PAGE")
+
+        Dim techItem24 As New ListViewItem("⎘")
+        ListViewG1.Items.Add(techItem24)
+        techItem24.SubItems.Add("2398")
+        techItem24.SubItems.Add("NEXT PAGE")
+
+        Dim techItem25 As New ListViewItem("⎙")
+        ListViewG1.Items.Add(techItem25)
+        techItem25.SubItems.Add("2399")
+        techItem25.SubItems.Add("PRINT SCREEN SYMBOL")
+
+        Dim techItem26 As New ListViewItem("⎚")
+        ListViewG1.Items.Add(techItem26)
+        techItem26.SubItems.Add("239A")
+        techItem26.SubItems.Add("CLEAR SCREEN SYMBOL")
+
+        Dim techItem27 As New ListViewItem("⎛")
+        ListViewG1.Items.Add(techItem27)
+        techItem27.SubItems.Add("239B")
+        techItem27.SubItems.Add("LEFT PARENTHESIS UPPER HOOK")
+
+        Dim techItem28 As New ListViewItem("⎜")
+        ListViewG1.Items.Add(techItem28)
+        techItem28.SubItems.Add("239C")
+        techItem28.SubItems.Add("LEFT PARENTHESIS EXTENSION")
+
+        Dim techItem29 As New ListViewItem("⎝")
+        ListViewG1.Items.Add(techItem29)
+        techItem29.SubItems.Add("239D")
+        techItem29.SubItems.Add("LEFT PARENTHESIS LOWER HOOK")
+
+        Dim techItem30 As New ListViewItem("⎞")
+        ListViewG1.Items.Add(techItem30)
+        techItem30.SubItems.Add("239E")
+        techItem30.SubItems.Add("RIGHT PARENTHESIS UPPER HOOK")
+
+        Dim techItem31 As New ListViewItem("⎟")
+        ListViewG1.Items.Add(techItem31)
+        techItem31.SubItems.Add("239F")
+        techItem31.SubItems.Add("RIGHT PARENTHESIS EXTENSION")
+
+        Dim techItem32 As New ListViewItem("⎠")
+        ListViewG1.Items.Add(techItem32)
+        techItem32.SubItems.Add("23A0")
+        techItem32.SubItems.Add("RIGHT PARENTHESIS LOWER HOOK")
+
+        Dim techItem33 As New ListViewItem("⎡")
+        ListViewG1.Items.Add(techItem33)
+        techItem33.SubItems.Add("23A1")
+        techItem33.SubItems.Add("LEFT SQUARE BRACKET UPPER CORNER")
+
+        Dim techItem34 As New ListViewItem("⎢")
+        ListViewG1.Items.Add(techItem34)
+        techItem34.SubItems.Add("23A2")
+        techItem34.SubItems.Add("LEFT SQUARE BRACKET EXTENSION")
+
+        Dim techItem35 As New ListViewItem("⎣")
+        ListViewG1.Items.Add(techItem35)
+        techItem35.SubItems.Add("23A3")
+        techItem35.SubItems.Add("LEFT SQUARE BRACKET LOWER CORNER")
+
+        Dim techItem36 As New ListViewItem("⎤")
+        ListViewG1.Items.Add(techItem36)
+        techItem36.SubItems.Add("23A4")
+        techItem36.SubItems.Add("RIGHT SQUARE BRACKET UPPER CORNER")
+
+        Dim techItem37 As New ListViewItem("⎥")
+        ListViewG1.Items.Add(techItem37)
+        techItem37.SubItems.Add("23A5")
+        techItem37.SubItems.Add("RIGHT SQUARE BRACKET EXTENSION")
+
+        Dim techItem38 As New ListViewItem("⎦")
+        ListViewG1.Items.Add(techItem38)
+        techItem38.SubItems.Add("23A6")
+        techItem38.SubItems.Add("RIGHT SQUARE BRACKET LOWER CORNER")
+
+        Dim techItem39 As New ListViewItem("⎧")
+        ListViewG1.Items.Add(techItem39)
+        techItem39.SubItems.Add("23A7")
+        techItem39.SubItems.Add("LEFT CURLY BRACKET UPPER HOOK")
+
+        Dim techItem40 As New ListViewItem("⎨")
+        ListViewG1.Items.Add(techItem40)
+        techItem40.SubItems.Add("23A8")
+        techItem40.SubItems.Add("LEFT CURLY BRACKET MIDDLE PIECE")
+
+        Dim techItem41 As New ListViewItem("⎩")
+        ListViewG1.Items.Add(techItem41)
+        techItem41.SubItems.Add("23A9")
+        techItem41.SubItems.Add("LEFT CURLY BRACKET LOWER HOOK")
+
+        Dim techItem42 As New ListViewItem("⎪")
+        ListViewG1.Items.Add(techItem42)
+        techItem42.SubItems.Add("23AA")
+        techItem42.SubItems.Add("CURLY BRACKET EXTENSION")
+
+        Dim techItem43 As New ListViewItem("⎫")
+        ListViewG1.Items.Add(techItem43)
+        techItem43.SubItems.Add("23AB")
+        techItem43.SubItems.Add("RIGHT CURLY BRACKET UPPER HOOK")
+
+        Dim techItem44 As New ListViewItem("⎬")
+        ListViewG1.Items.Add(techItem44)
+        techItem44.SubItems.Add("23AC")
+        techItem44.SubItems.Add("RIGHT CURLY BRACKET MIDDLE PIECE")
+
+        Dim techItem45 As New ListViewItem("⎭")
+        ListViewG1.Items.Add(techItem45)
+        techItem45.SubItems.Add("23AD")
+        techItem45.SubItems.Add("RIGHT CURLY BRACKET LOWER HOOK")
+
+        Dim techItem46 As New ListViewItem("⎮")
+        ListViewG1.Items.Add(techItem46)
+        techItem46.SubItems.Add("23AE")
+        techItem46.SubItems.Add("INTEGRAL EXTENSION")
+
+        Dim techItem47 As New ListViewItem("⎯")
+        ListViewG1.Items.Add(techItem47)
+        techItem47.SubItems.Add("23AF")
+        techItem47.SubItems.Add("HORIZONTAL LINE EXTENSION")
+
+        Dim techItem48 As New ListViewItem("⎰")
+        ListViewG1.Items.Add(techItem48)
+        techItem48.SubItems.Add("23B0")
+        techItem48.SubItems.Add("UPPER LEFT OR LOWER RIGHT CURLY BRACKET SECTION")
+
+        Dim techItem49 As New ListViewItem("⎱")
+        ListViewG1.Items.Add(techItem49)
+        techItem49.SubItems.Add("23B1")
+        techItem49.SubItems.Add("UPPER RIGHT OR LOWER LEFT CURLY BRACKET SECTION")
+
+        Dim techItem50 As New ListViewItem("⎲")
+        ListViewG1.Items.Add(techItem50)
+        techItem50.SubItems.Add("23B2")
+        techItem50.SubItems.Add("SUMMATION TOP")
+
+        Dim techItem51 As New ListViewItem("⎳")
+        ListViewG1.Items.Add(techItem51)
+        techItem51.SubItems.Add("23B3")
+        techItem51.SubItems.Add("SUMMATION BOTTOM")
+
+        Dim techItem52 As New ListViewItem("⎴")
+        ListViewG1.Items.Add(techItem52)
+        techItem52.SubItems.Add("23B4")
+        techItem52.SubItems.Add("TOP SQUARE BRACKET")
+
+        Dim techItem53 As New ListViewItem("⎵")
+        ListViewG1.Items.Add(techItem53)
+        techItem53.SubItems.Add("23B5")
+        techItem53.SubItems.Add("BOTTOM SQUARE BRACKET")
+
+        Dim techItem54 As New ListViewItem("⎶")
+        ListViewG1.Items.Add(techItem54)
+        techItem54.SubItems.Add("23B6")
+        techItem54.SubItems.Add("BOTTOM SQUARE BRACKET OVER TOP SQUARE BRACKET")
+
+        Dim techItem55 As New ListViewItem("⎷")
+        ListViewG1.Items.Add(techItem55)
+        techItem55.SubItems.Add("23B7")
+        techItem55.SubItems.Add("RADICAL SYMBOL BOTTOM")
+
+        Dim techItem56 As New ListViewItem("⎸")
+        ListViewG1.Items.Add(techItem56)
+        techItem56.SubItems.Add("23B8")
+        techItem56.SubItems.Add("LEFT VERTICAL BOX LINE")
+
+        Dim techItem57 As New ListViewItem("⎹")
+        ListViewG1.Items.Add(techItem57)
+        techItem57.SubItems.Add("23B9")
+        techItem57.SubItems.Add("RIGHT VERTICAL BOX LINE")
+
+        Dim techItem58 As New ListViewItem("⎺")
+        ListViewG1.Items.Add(techItem58)
+        techItem58.SubItems.Add("23BA")
+        techItem58.SubItems.Add("HORIZONTAL SCAN LINE-1")
+
+        Dim techItem59 As New ListViewItem("⎻")
+        ListViewG1.Items.Add(techItem59)
+        techItem59.SubItems.Add("23BB")
+        techItem59.SubItems.Add("HORIZONTAL SCAN LINE-3")
+
+        Dim techItem60 As New ListViewItem("⎼")
+        ListViewG1.Items.Add(techItem60)
+        techItem60.SubItems.Add("23BC")
+        techItem60.SubItems.Add("HORIZONTAL SCAN LINE-7")
+
+        Dim techItem61 As New ListViewItem("⎽")
+        ListViewG1.Items.Add(techItem61)
+        techItem61.SubItems.Add("23BD")
+        techItem61.SubItems.Add("HORIZONTAL SCAN LINE-9")
+
+        Dim techItem62 As New ListViewItem("⎾")
+        ListViewG1.Items.Add(techItem62)
+        techItem62.SubItems.Add("23BE")
+        techItem62.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND TOP RIGHT")
+
+        Dim techItem63 As New ListViewItem("⎿")
+        ListViewG1.Items.Add(techItem63)
+        techItem63.SubItems.Add("23BF")
+        techItem63.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND BOTTOM RIGHT")
+
+        Dim techItem64 As New ListViewItem("⏀")
+        ListViewG1.Items.Add(techItem64)
+        techItem64.SubItems.Add("23C0")
+        techItem64.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL WITH CIRCLE")
+
+        Dim techItem65 As New ListViewItem("⏁")
+        ListViewG1.Items.Add(techItem65)
+        techItem65.SubItems.Add("23C1")
+        techItem65.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH CIRCLE")
+
+        Dim techItem66 As New ListViewItem("⏂")
+        ListViewG1.Items.Add(techItem66)
+        techItem66.SubItems.Add("23C2")
+        techItem66.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH CIRCLE")
+
+        Dim techItem67 As New ListViewItem("⏃")
+        ListViewG1.Items.Add(techItem67)
+        techItem67.SubItems.Add("23C3")
+        techItem67.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL WITH TRIANGLE")
+
+        Dim techItem68 As New ListViewItem("⏄")
+        ListViewG1.Items.Add(techItem68)
+        techItem68.SubItems.Add("23C4")
+        techItem68.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH TRIANGLE")
+
+        Dim techItem69 As New ListViewItem("⏅")
+        ListViewG1.Items.Add(techItem69)
+        techItem69.SubItems.Add("23C5")
+        techItem69.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH TRIANGLE")
+
+        Dim techItem70 As New ListViewItem("⏆")
+        ListViewG1.Items.Add(techItem70)
+        techItem70.SubItems.Add("23C6")
+        techItem70.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND WAVE")
+
+        Dim techItem71 As New ListViewItem("⏇")
+        ListViewG1.Items.Add(techItem71)
+        techItem71.SubItems.Add("23C7")
+        techItem71.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL WITH WAVE")
+
+        Dim techItem72 As New ListViewItem("⏈")
+        ListViewG1.Items.Add(techItem72)
+        techItem72.SubItems.Add("23C8")
+        techItem72.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL WITH WAVE")
+
+        Dim techItem73 As New ListViewItem("⏉")
+        ListViewG1.Items.Add(techItem73)
+        techItem73.SubItems.Add("23C9")
+        techItem73.SubItems.Add("DENTISTRY SYMBOL LIGHT DOWN AND HORIZONTAL")
+
+        Dim techItem74 As New ListViewItem("⏊")
+        ListViewG1.Items.Add(techItem74)
+        techItem74.SubItems.Add("23CA")
+        techItem74.SubItems.Add("DENTISTRY SYMBOL LIGHT UP AND HORIZONTAL")
+
+        Dim techItem75 As New ListViewItem("⏋")
+        ListViewG1.Items.Add(techItem75)
+        techItem75.SubItems.Add("23CB")
+        techItem75.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND TOP LEFT")
+
+        Dim techItem76 As New ListViewItem("⏌")
+        ListViewG1.Items.Add(techItem76)
+        techItem76.SubItems.Add("23CC")
+        techItem76.SubItems.Add("DENTISTRY SYMBOL LIGHT VERTICAL AND BOTTOM LEFT")
+
+        Dim techItem77 As New ListViewItem("⏍")
+        ListViewG1.Items.Add(techItem77)
+        techItem77.SubItems.Add("23CD")
+        techItem77.SubItems.Add("SQUARE FOOT")
+
+        Dim techItem78 As New ListViewItem("⏎")
+        ListViewG1.Items.Add(techItem78)
+        techItem78.SubItems.Add("23CE")
+        techItem78.SubItems.Add("RETURN SYMBOL")
+
+        Dim techItem79 As New ListViewItem("⏏")
+        ListViewG1.Items.Add(techItem79)
+        techItem79.SubItems.Add("23CF")
+        techItem79.SubItems.Add("EJECT SYMBOL")
+
+        Dim techItem80 As New ListViewItem("⏐")
+        ListViewG1.Items.Add(techItem80)
+        techItem80.SubItems.Add("23D0")
+        techItem80.SubItems.Add("VERTICAL LINE EXTENSION")
+
+        Dim techItem81 As New ListViewItem("⏑")
+        ListViewG1.Items.Add(techItem81)
+        techItem81.SubItems.Add("23D1")
+        techItem81.SubItems.Add("METRICAL BREVE")
+
+        Dim techItem82 As New ListViewItem("⏒")
+        ListViewG1.Items.Add(techItem82)
+        techItem82.SubItems.Add("23D2")
+        techItem82.SubItems.Add("METRICAL LONG OVER SHORT")
+
+        Dim techItem83 As New ListViewItem("⏓")
+        ListViewG1.Items.Add(techItem83)
+        techItem83.SubItems.Add("23D3")
+        techItem83.SubItems.Add("METRICAL SHORT OVER LONG")
+
+        Dim techItem84 As New ListViewItem("⏔")
+        ListViewG1.Items.Add(techItem84)
+        techItem84.SubItems.Add("23D4")
+        techItem84.SubItems.Add("METRICAL LONG OVER TWO SHORTS")
+
+        Dim techItem85 As New ListViewItem("⏕")
+        ListViewG1.Items.Add(techItem85)
+        techItem85.SubItems.Add("23D5")
+        techItem85.SubItems.Add("METRICAL TWO SHORTS OVER LONG")
+
+        Dim techItem86 As New ListViewItem("⏖")
+        ListViewG1.Items.Add(techItem86)
+        techItem86.SubItems.Add("23D6")
+        techItem86.SubItems.Add("METRICAL TWO SHORTS JOINED")
+
+        Dim techItem87 As New ListViewItem("⏗")
+        ListViewG1.Items.Add(techItem87)
+        techItem87.SubItems.Add("23D7")
+        techItem87.SubItems.Add("METRICAL TRISEME")
+
+        Dim techItem88 As New ListViewItem("⏘")
+        ListViewG1.Items.Add(techItem88)
+        techItem88.SubItems.Add("23D8")
+        techItem88.SubItems.Add("METRICAL TETRASEME")
+
+        Dim techItem89 As New ListViewItem("⏙")
+        ListViewG1.Items.Add(techItem89)
+        techItem89.SubItems.Add("23D9")
+        techItem89.SubItems.Add("METRICAL PENTASEME")
+
+        Dim techItem90 As New ListViewItem("⏚")
+        ListViewG1.Items.Add(techItem90)
+        techItem90.SubItems.Add("23DA")
+        techItem90.SubItems.Add("EARTH GROUND")
+
+        Dim techItem91 As New ListViewItem("⏛")
+        ListViewG1.Items.Add(techItem91)
+        techItem91.SubItems.Add("23DB")
+        techItem91.SubItems.Add("FUSE")
+
+        Dim techItem92 As New ListViewItem("⏜")
+        ListViewG1.Items.Add(techItem92)
+        techItem92.SubItems.Add("23DC")
+        techItem92.SubItems.Add("TOP PARENTHESIS")
+
+        Dim techItem93 As New ListViewItem("⏝")
+        ListViewG1.Items.Add(techItem93)
+        techItem93.SubItems.Add("23DD")
+        techItem93.SubItems.Add("BOTTOM PARENTHESIS")
+
+        Dim techItem94 As New ListViewItem("⏞")
+        ListViewG1.Items.Add(techItem94)
+        techItem94.SubItems.Add("23DE")
+        techItem94.SubItems.Add("TOP CURLY BRACKET")
+
+        Dim techItem95 As New ListViewItem("⏟")
+        ListViewG1.Items.Add(techItem95)
+        techItem95.SubItems.Add("23DF")
+        techItem95.SubItems.Add("BOTTOM CURLY BRACKET")
+
+        Dim techItem96 As New ListViewItem("⏠")
+        ListViewG1.Items.Add(techItem96)
+        techItem96.SubItems.Add("23E0")
+        techItem96.SubItems.Add("TOP TORTOISE SHELL BRACKET")
+
+        Dim techItem97 As New ListViewItem("⏡")
+        ListViewG1.Items.Add(techItem97)
+        techItem97.SubItems.Add("23E1")
+        techItem97.SubItems.Add("BOTTOM TORTOISE SHELL BRACKET")
+
+        Dim techItem98 As New ListViewItem("⏢")
+        ListViewG1.Items.Add(techItem98)
+        techItem98.SubItems.Add("23E2")
+        techItem98.SubItems.Add("WHITE TRAPEZIUM")
+
+        Dim techItem99 As New ListViewItem("⏣")
+        ListViewG1.Items.Add(techItem99)
+        techItem99.SubItems.Add("23E3")
+        techItem99.SubItems.Add("BENZENE RING WITH CIRCLE")
+
+        Dim techItem100 As New ListViewItem("⏤")
+        ListViewG1.Items.Add(techItem100)
+        techItem100.SubItems.Add("23E4")
+        techItem100.SubItems.Add("STRAIGHTNESS")
+
+        Dim techItem101 As New ListViewItem("⏥")
+        ListViewG1.Items.Add(techItem101)
+        techItem101.SubItems.Add("23E5")
+        techItem101.SubItems.Add("FLATNESS")
+
+        Dim techItem102 As New ListViewItem("⏦")
+        ListViewG1.Items.Add(techItem102)
+        techItem102.SubItems.Add("23E6")
+        techItem102.SubItems.Add("AC CURRENT")
+
+        Dim techItem103 As New ListViewItem("⏧")
+        ListViewG1.Items.Add(techItem103)
+        techItem103.SubItems.Add("23E7")
+        techItem103.SubItems.Add("ELECTRICAL INTERSECTION")
+
+        Dim techItem104 As New ListViewItem("⏨")
+        ListViewG1.Items.Add(techItem104)
+        techItem104.SubItems.Add("23E8")
+        techItem104.SubItems.Add("DECIMAL EXPONENT SYMBOL")
 
     End Sub
 
