@@ -1,7 +1,3 @@
-Imports System.IO
-Imports Microsoft.Win32
-Imports System.Runtime.InteropServices
-
 Partial Public Class Form1g
     Inherits System.Windows.Forms.Form
 

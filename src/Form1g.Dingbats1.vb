@@ -1,5 +1,3 @@
-Imports System.Media.SystemSounds
-
 Partial Public Class Form1g
     Inherits System.Windows.Forms.Form
 

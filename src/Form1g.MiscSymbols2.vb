@@ -1,10 +1,3 @@
-Imports System.Security
-Imports System.Threading
-Imports System.GC
-Imports System.Runtime.InteropServices
-Imports System.Threading.Timer
-Imports System.Resources
-
 Partial Public Class Form1g
     Inherits System.Windows.Forms.Form
 

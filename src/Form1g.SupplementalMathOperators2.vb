@@ -1,6 +1,3 @@
-Imports Microsoft.VisualBasic.FileIO.FileSystem
-Imports System.IO.Directory
-
 Partial Public Class Form1g
     Inherits System.Windows.Forms.Form
 

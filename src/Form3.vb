@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Drawing.Drawing2D.InterpolationMode
-Imports System.Drawing
 
 Public Class Form3
 

@@ -1,6 +1,3 @@
-Imports System.IO.File
-
-
 Public Class Form5
 
 

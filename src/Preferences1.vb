@@ -1,11 +1,5 @@
-Imports System.Drawing.Imaging
-Imports System.Drawing.Drawing2D
-Imports Microsoft.Win32
-Imports System.Runtime.InteropServices
 Imports System.IO
-Imports System.ComponentModel
 Imports System.Threading
-Imports System.Security.Cryptography
 
 Public Class Preferences1
 
